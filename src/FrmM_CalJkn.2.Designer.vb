@@ -1,0 +1,53 @@
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C001 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P100 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0313 As System.Windows.Forms.GroupBox
+    Friend WithEvents Cmb_gm0100 As System.Windows.Forms.ComboBox
+    Friend WithEvents Gpb_gm0304 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0105 As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_gm0110 As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_gm0104 As System.Windows.Forms.TextBox
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0309 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0103 As System.Windows.Forms.TextBox
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0310 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0108 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0107 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0305 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0308 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0102 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0302_KsoIchi As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0101 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0301_KsoIchi As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0100 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0300_KsoIchi As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0307 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0106 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0105 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0306 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0104 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0103 As System.Windows.Forms.RadioButton
+    Friend WithEvents Bt_Help010 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0300 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0102 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0101 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0100 As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_P101 As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_gm0130 As System.Windows.Forms.TextBox
+    Friend WithEvents Bt_Help011 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0701 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0139 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0701_alpha As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0138 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0700_alpha As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0013 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0109 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,55 @@
+Partial Class FrmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Rbt_gm0132 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0131 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0130 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0700 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0132 As System.Windows.Forms.TextBox
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0131 As System.Windows.Forms.TextBox
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Tab_P102 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0101 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0177 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0176 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0104 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0179 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0178 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm0100 As System.Windows.Forms.Panel
+    Friend WithEvents Panel94 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm0113 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0112 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0111 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0110 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Pic_gm0101 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel81 As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_gm0102 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0103 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Pic_gm0100 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lbl_gm0101 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0100 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0108 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0111 As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_gm0101 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0100 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm0110 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0175 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0173 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0174 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0172 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pic_gm0800 As System.Windows.Forms.PictureBox
+    Friend WithEvents Bt_Help012 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0105 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0107 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0171 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0170 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_bk0059 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0061 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_bk0008 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label325 As System.Windows.Forms.Label
+    Friend WithEvents Label326 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0033 As System.Windows.Forms.TextBox
+    Friend WithEvents Label327 As System.Windows.Forms.Label
+    Friend WithEvents Label328 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0034 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0038 As System.Windows.Forms.TextBox
+    Friend WithEvents Label329 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0037 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0035 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0036 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_bk0011 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label330 As System.Windows.Forms.Label
+    Friend WithEvents Label331 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0051 As System.Windows.Forms.TextBox
+    Friend WithEvents Label332 As System.Windows.Forms.Label
+    Friend WithEvents Label333 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0052 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0056 As System.Windows.Forms.TextBox
+    Friend WithEvents Label334 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0055 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0053 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0054 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_bk0007 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label335 As System.Windows.Forms.Label
+    Friend WithEvents Label336 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0027 As System.Windows.Forms.TextBox
+    Friend WithEvents Label337 As System.Windows.Forms.Label
+    Friend WithEvents Label339 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0028 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0032 As System.Windows.Forms.TextBox
+    Friend WithEvents Label340 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0031 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0029 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0030 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_bk0004 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_bk0006 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label341 As System.Windows.Forms.Label
+    Friend WithEvents Label342 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0021 As System.Windows.Forms.TextBox
+    Friend WithEvents Label343 As System.Windows.Forms.Label
+    Friend WithEvents Label344 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0001 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0005 As System.Windows.Forms.TextBox
+    Friend WithEvents Label362 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0004 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0002 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0003 As System.Windows.Forms.TextBox
+    Friend WithEvents Label363 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Txt_bk0064 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_bk0060 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0301 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0303 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_sf0003 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0301_Tawami As System.Windows.Forms.Label
+    Friend WithEvents Txt_sf0002 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0300_Tawami As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0302 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_sf0001 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0301_FreeArs As System.Windows.Forms.Label
+    Friend WithEvents Txt_sf0000 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gm0300_FreeArs As System.Windows.Forms.Label
+    Friend WithEvents Rbt_sf0001 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_sf0000 As System.Windows.Forms.RadioButton
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Tab_P000 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Bt_Help000 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0003 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0004 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0003 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0000 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0000 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0006 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0008 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0007 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0001 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rbt_gm0002 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0001 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_gm0000 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0005 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0008 As System.Windows.Forms.TextBox
+    Friend WithEvents Label258 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,32 @@
+Option Strict On
+Public Class frm_Jyobu_mu
+
+
+    Private Sub frm_Jyoubu_mu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Enabled = True
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+
+        ' One decimal matches the listed entries 0.5 to 0.8.
+        cmd_mu.Text = Format(KentMu, "0.0")
+
+    End Sub
+
+    Private Sub Btn_OK_Click(sender As Object, e As EventArgs) Handles Btn_OK.Click
+
+        ' Typed values outside the list are accepted too.
+        KentMu = CDbl(cmd_mu.Text)
+
+        ButtonSw = 0
+        Enabled = False
+        Me.Dispose()
+
+    End Sub
+
+    Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Cancel.Click
+        ButtonSw = 1
+        Enabled = False
+        Me.Dispose()
+    End Sub
+
+End Class
