@@ -50,7 +50,7 @@ Partial Class FrmM_NinDos_Dat
         Me.Label18 = New System.Windows.Forms.Label()
         Me.Pnl_gm05005 = New System.Windows.Forms.Panel()
         Me.Label21 = New System.Windows.Forms.Label()
-        Me.GridofDList = New SOLLAZA.GARDENIA_GRID()
+        Me.GridofDList = New SOLLAZA.AEC_GRID()
         Me.TabControl2.SuspendLayout()
         Me.Tab_P00.SuspendLayout()
         Me.GroupBox1.SuspendLayout()

@@ -1,4 +1,3 @@
-Imports include.WTN
 
 Public Class FrmM_NinDos_Knt
     Public K_Index As Integer '0=矢板 1=杭
@@ -37,11 +36,11 @@ Public Class FrmM_NinDos_Knt
             Dim iSCase As Integer
             Dim iDCase As Integer
             For Index = 0 To 3 - 1
-                iSCase = jk.c_case(Index)
+                iSCase = WTN.jk.c_case(Index)
                 iDCase = 1
                 ' Standards 1 and 3 never show the third case; standard 3 also passes 0 as the
                 ' page-name argument.
-                Select Case jk.skijun
+                Select Case WTN.jk.skijun
                     Case 1
                         If Index = 2 Then iSCase = 0
                     Case 3
@@ -60,10 +59,10 @@ Public Class FrmM_NinDos_Knt
         For pIndex = 0 To frmPos.Length - 1
             Dim iSCase As Integer
             For Index = 0 To 3 - 1
-                iSCase = jk.c_case(Index)
+                iSCase = WTN.jk.c_case(Index)
                 ' Must skip the same cases as Set_TabData_NDs so only pages that were shown are
                 ' read back.
-                Select Case jk.skijun
+                Select Case WTN.jk.skijun
                     Case 1, 3 'H17.6
                         If Index = 2 Then iSCase = 0
                 End Select

@@ -323,13 +323,13 @@ Public Class FrmM_YitSgn
         Grid.Columns(6).HeaderCell.Value = "断面積(cm²/m)"
 
         '行ごとヘルプメッセージと大きさ
-        Grid.set_GARDENIA_HelpMsgTxt(0, 0, "鋼管矢板の外径を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(1, 0, "鋼管矢板の厚みを入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(2, 0, "矢板の継手の型を選択します")
-        Grid.set_GARDENIA_HelpMsgTxt(3, 0, "矢板の継手で継手有効間隔入力を選択した場合に継手の有効間隔を直接入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(4, 0, "鋼管矢板の断面二次モーメントを入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(5, 0, "鋼管矢板の断面係数を入力します")
-        Grid.set_GARDENIA_HelpMsgTxt(6, 0, "鋼管矢板の断面積を入力します")
+        Grid.GARDENIA_HelpMsgTxt(0, 0) = "鋼管矢板の外径を入力します"
+        Grid.GARDENIA_HelpMsgTxt(1, 0) = "鋼管矢板の厚みを入力します"
+        Grid.GARDENIA_HelpMsgTxt(2, 0) = "矢板の継手の型を選択します"
+        Grid.GARDENIA_HelpMsgTxt(3, 0) = "矢板の継手で継手有効間隔入力を選択した場合に継手の有効間隔を直接入力します"
+        Grid.GARDENIA_HelpMsgTxt(4, 0) = "鋼管矢板の断面二次モーメントを入力します"
+        Grid.GARDENIA_HelpMsgTxt(5, 0) = "鋼管矢板の断面係数を入力します"
+        Grid.GARDENIA_HelpMsgTxt(6, 0) = "鋼管矢板の断面積を入力します"
 
         'ComboBox
         Grid.Set_CellTVal(3, 2, "二港湾型(L-T型)[L-65×65×8]")

@@ -1,5 +1,4 @@
 Option Compare Text
-Imports include.WTN
 
 Public Class frmAPDHaraOks
     ''' <summary>
@@ -89,21 +88,21 @@ Public Class frmAPDHaraOks
     End Sub
     Private Sub frmAPDHaraOks_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        HOS.count = 0
-        HOS.Init()
+        WTN.HOS.count = 0
+        WTN.HOS.Init()
 
-        For i = 1 To Hrs.count
+        For i = 1 To WTN.Hrs.count
             ' A negative number marks an entry that was removed (see the OK handler), so it is not
             ' copied.
-            If Hrs.dsw(i) = 1 And Hrs.no(i) > 0 Then
+            If WTN.Hrs.dsw(i) = 1 And WTN.Hrs.no(i) > 0 Then
 
-                HOS.no(HOS.count) = Hrs.no(i)
-                HOS.nm(HOS.count) = Hrs.nm(i)
-                HOS.ii(HOS.count) = Hrs.ii(i)
-                HOS.ZZ(HOS.count) = Hrs.ZZ(i)
-                HOS.fg(HOS.count) = Hrs.fg(i)
-                HOS.dsw(HOS.count) = Hrs.dsw(i)
-                HOS.count = HOS.count + 1
+                WTN.HOS.no(WTN.HOS.count) = WTN.Hrs.no(i)
+                WTN.HOS.nm(WTN.HOS.count) = WTN.Hrs.nm(i)
+                WTN.HOS.ii(WTN.HOS.count) = WTN.Hrs.ii(i)
+                WTN.HOS.ZZ(WTN.HOS.count) = WTN.Hrs.ZZ(i)
+                WTN.HOS.fg(WTN.HOS.count) = WTN.Hrs.fg(i)
+                WTN.HOS.dsw(WTN.HOS.count) = WTN.Hrs.dsw(i)
+                WTN.HOS.count = WTN.HOS.count + 1
             End If
         Next
         Call Set_Grid_APDHrOks_Data(GridofAPDHrOks)
@@ -112,23 +111,23 @@ Public Class frmAPDHaraOks
     End Sub
     Private Sub Set_Grid_APDHrOks_Data(ByVal Grid As AEC_GRID)
 
-        For i = 0 To HOS.count - 1
+        For i = 0 To WTN.HOS.count - 1
             Grid.Rows(i).HeaderCell.Value = CType(i + 1, String)
-            Grid.Rows(i).Cells(0).Value = HOS.nm(i)
+            Grid.Rows(i).Cells(0).Value = WTN.HOS.nm(i)
             ' "##0" rounds to a whole number (1234.6 shows as "1235"). That rounded text is what
             ' OK reads back.
-            Grid.Rows(i).Cells(1).Value = Format(HOS.ii(i), "##0")
-            Grid.Rows(i).Cells(2).Value = Format(HOS.ZZ(i), "##0")
+            Grid.Rows(i).Cells(1).Value = Format(WTN.HOS.ii(i), "##0")
+            Grid.Rows(i).Cells(2).Value = Format(WTN.HOS.ZZ(i), "##0")
         Next
 
         ' Rows after the data are cleared so leftover values are not read back on OK.
-        For i = HOS.count To Grid.RowCount - 1
+        For i = WTN.HOS.count To Grid.RowCount - 1
             Grid.Rows(i).HeaderCell.Value = ""
             For j = 0 To Grid.ColumnCount - 1
                 Grid.Rows(i).Cells(j).Value = ""
             Next
         Next
-        Grid.AEC_RowCount = HOS.count
+        Grid.AEC_RowCount = WTN.HOS.count
 
     End Sub
     Private Sub Get_Grid_APDHrOks_Data(ByVal Grid As AEC_GRID)
@@ -158,14 +157,14 @@ Public Class frmAPDHaraOks
             End If
         Next
         ' The loop stops at the first invalid row, or ends at RowCount (30) if every row is valid.
-        HOS.count = i
-        For i = 0 To HOS.count - 1
-            HOS.nm(i) = Grid.Rows(i).Cells(0).Value
-            HOS.ii(i) = Val(Grid.Rows(i).Cells(1).Value)
-            HOS.ZZ(i) = Val(Grid.Rows(i).Cells(2).Value)
+        WTN.HOS.count = i
+        For i = 0 To WTN.HOS.count - 1
+            WTN.HOS.nm(i) = Grid.Rows(i).Cells(0).Value
+            WTN.HOS.ii(i) = Val(Grid.Rows(i).Cells(1).Value)
+            WTN.HOS.ZZ(i) = Val(Grid.Rows(i).Cells(2).Value)
 
-            HOS.dsw(i) = 1
-            HOS.no(i) = i + 1
+            WTN.HOS.dsw(i) = 1
+            WTN.HOS.no(i) = i + 1
         Next
 
     End Sub
@@ -184,63 +183,63 @@ Public Class frmAPDHaraOks
         ' HOS already holds the grid values here. On a duplicate the dialog stays open and Hrs is
         ' left unchanged. Under Option Compare Text, names that differ only in case count as
         ' duplicates.
-        For i = 0 To HOS.count - 1 '入力データ重複チェック(HOS)
-            For j = i + 1 To HOS.count - 1
-                If HOS.nm(i) = HOS.nm(j) Then
+        For i = 0 To WTN.HOS.count - 1 '入力データ重複チェック(HOS)
+            For j = i + 1 To WTN.HOS.count - 1
+                If WTN.HOS.nm(i) = WTN.HOS.nm(j) Then
                     AS_MSG_BOX.AS_MSG("腹起こし材名称が重複しています。", MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "エラー", Nothing)
                     Exit Sub
                 End If
             Next
         Next
 
-        For i = 1 To Hrs.count - 1
-            If Hrs.dsw(i) = 1 And Hrs.no(i) > 0 Then
-                For j = 0 To HOS.count - 1
-                    If Trim(Hrs.nm(i)) = HOS.nm(j) Then
+        For i = 1 To WTN.Hrs.count - 1
+            If WTN.Hrs.dsw(i) = 1 And WTN.Hrs.no(i) > 0 Then
+                For j = 0 To WTN.HOS.count - 1
+                    If Trim(WTN.Hrs.nm(i)) = WTN.HOS.nm(j) Then
                         Exit For
                     End If
                 Next
-                If j = HOS.count Then
+                If j = WTN.HOS.count Then
                     ' Entries no longer in the grid are negated rather than deleted, so their
                     ' numbers stay reserved.
-                    Hrs.no(i) = -Hrs.no(i)
+                    WTN.Hrs.no(i) = -WTN.Hrs.no(i)
                 End If
             End If
         Next
-        For i = 0 To HOS.count - 1
-            For j = 0 To Hrs.count - 1
-                If Hrs.dsw(j) = 1 And Hrs.no(j) > 0 Then
-                    If HOS.nm(i) = Hrs.nm(j) Then
+        For i = 0 To WTN.HOS.count - 1
+            For j = 0 To WTN.Hrs.count - 1
+                If WTN.Hrs.dsw(j) = 1 And WTN.Hrs.no(j) > 0 Then
+                    If WTN.HOS.nm(i) = WTN.Hrs.nm(j) Then
                         Exit For
                     End If
                 End If
             Next
 
-            If j = Hrs.count Then
+            If j = WTN.Hrs.count Then
                 ' Numbers are limited to 1 to 99. Abs makes the numbers of removed entries count
                 ' as taken.
                 For j = 1 To 99         '番号決定
 
-                    For k = 1 To Hrs.count
-                        If Hrs.dsw(k) = 1 Then
-                            If j = Math.Abs(Hrs.no(k)) Then
+                    For k = 1 To WTN.Hrs.count
+                        If WTN.Hrs.dsw(k) = 1 Then
+                            If j = Math.Abs(WTN.Hrs.no(k)) Then
                                 Exit For
                             End If
                         End If
                     Next
 
-                    If k = Hrs.count Then
+                    If k = WTN.Hrs.count Then
                         a = j
-                        Hrs.no(Hrs.count) = a
-                        Hrs.nm(Hrs.count) = HOS.nm(i)
-                        Hrs.ii(Hrs.count) = HOS.ii(i)
-                        Hrs.ZZ(Hrs.count) = HOS.ZZ(i)
-                        Hrs.fg(Hrs.count) = 0
-                        Hrs.dsw(Hrs.count) = 1
-                        Hrs.count = Hrs.count + 1
+                        WTN.Hrs.no(WTN.Hrs.count) = a
+                        WTN.Hrs.nm(WTN.Hrs.count) = WTN.HOS.nm(i)
+                        WTN.Hrs.ii(WTN.Hrs.count) = WTN.HOS.ii(i)
+                        WTN.Hrs.ZZ(WTN.Hrs.count) = WTN.HOS.ZZ(i)
+                        WTN.Hrs.fg(WTN.Hrs.count) = 0
+                        WTN.Hrs.dsw(WTN.Hrs.count) = 1
+                        WTN.Hrs.count = WTN.Hrs.count + 1
 
-                        HOS.no(i) = a
-                        HOS.dsw(i) = 1
+                        WTN.HOS.no(i) = a
+                        WTN.HOS.dsw(i) = 1
 
                         Exit For
                     End If
@@ -249,7 +248,7 @@ Public Class frmAPDHaraOks
 
             Else
                 ' A name already in Hrs keeps its existing number.
-                HOS.no(i) = Hrs.no(j)
+                WTN.HOS.no(i) = WTN.Hrs.no(j)
             End If
         Next
 
@@ -257,14 +256,14 @@ Public Class frmAPDHaraOks
 
         ' Count is raised before each write, so these entries occupy slots from old count + 1
         ' onward, matching the 1-based loop in Load.
-        For i = 0 To HOS.count - 1
-            Hrs.count = Hrs.count + 1
-            Hrs.no(Hrs.count) = HOS.no(i)
-            Hrs.nm(Hrs.count) = HOS.nm(i)
-            Hrs.ii(Hrs.count) = HOS.ii(i)
-            Hrs.ZZ(Hrs.count) = HOS.ZZ(i)
-            Hrs.fg(Hrs.count) = HOS.fg(i)
-            Hrs.dsw(Hrs.count) = HOS.dsw(i)
+        For i = 0 To WTN.HOS.count - 1
+            WTN.Hrs.count = WTN.Hrs.count + 1
+            WTN.Hrs.no(WTN.Hrs.count) = WTN.HOS.no(i)
+            WTN.Hrs.nm(WTN.Hrs.count) = WTN.HOS.nm(i)
+            WTN.Hrs.ii(WTN.Hrs.count) = WTN.HOS.ii(i)
+            WTN.Hrs.ZZ(WTN.Hrs.count) = WTN.HOS.ZZ(i)
+            WTN.Hrs.fg(WTN.Hrs.count) = WTN.HOS.fg(i)
+            WTN.Hrs.dsw(WTN.Hrs.count) = WTN.HOS.dsw(i)
         Next
 
         Me.Dispose()
@@ -308,21 +307,21 @@ Public Class frmAPDHaraOks
             Call FILE_IO_Hrok.Get_AddHaraOKS_Data(StrAddHaraOK, openFileName)
 
             '断面性能の検証で作成したファイルデータを転換する
-            KOU.count = 0
+            WTN.KOU.count = 0
             ' Only active entries with a positive number are carried over; Nya is read from index
             ' 0.
-            With Nya
-                For i = 0 To Nya.count - 1
+            With WTN.Nya
+                For i = 0 To WTN.Nya.count - 1
                     If .dsw(i) = 1 And .no(i) > 0 Then
-                        KOU.no(KOU.count) = .no(i)
-                        KOU.nm(KOU.count) = .nm(i)
-                        KOU.ii(KOU.count) = .ii(i)
-                        KOU.ZZ(KOU.count) = .ZZ(i)
-                        KOU.Mr(KOU.count) = .Mr(i)
-                        KOU.W(KOU.count) = .W(i)
-                        KOU.m_A(KOU.count) = .m_A(i)
-                        KOU.dsw(KOU.count) = .dsw(i)
-                        KOU.count = KOU.count + 1
+                        WTN.KOU.no(WTN.KOU.count) = .no(i)
+                        WTN.KOU.nm(WTN.KOU.count) = .nm(i)
+                        WTN.KOU.ii(WTN.KOU.count) = .ii(i)
+                        WTN.KOU.ZZ(WTN.KOU.count) = .ZZ(i)
+                        WTN.KOU.Mr(WTN.KOU.count) = .Mr(i)
+                        WTN.KOU.W(WTN.KOU.count) = .W(i)
+                        WTN.KOU.m_A(WTN.KOU.count) = .m_A(i)
+                        WTN.KOU.dsw(WTN.KOU.count) = .dsw(i)
+                        WTN.KOU.count = WTN.KOU.count + 1
                     End If
                 Next
             End With

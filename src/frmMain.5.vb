@@ -674,7 +674,7 @@ Partial Public Class frmMain
         Dim flah As Integer
         ' Str_pdf is a bare file name, so ShellExecute resolves it against the current directory,
         ' which is set to WTN_PATH first.
-        Microsoft.VisualBasic.FileSystem.ChDrive(WTN_PATH)
+        ChDrive(WTN_PATH)
         Microsoft.VisualBasic.FileSystem.ChDir(WTN_PATH)
         Str_pdf = "操作説明.pdf"
         '-----------------------------------------
@@ -691,7 +691,7 @@ Partial Public Class frmMain
         Dim Str_pdf As String
         Dim flah As Integer
         ' The same lookup is used as for the manual, so this PDF must also be in WTN_PATH.
-        Microsoft.VisualBasic.FileSystem.ChDrive(WTN_PATH)
+        ChDrive(WTN_PATH)
         Microsoft.VisualBasic.FileSystem.ChDir(WTN_PATH)
         Str_pdf = "商品概説.pdf"
         '-----------------------------------------

@@ -181,7 +181,7 @@ Partial Class frmRslt
         Me.Lbl_Tai_Rst_Title = New System.Windows.Forms.Label()
         Me.Panel31 = New System.Windows.Forms.Panel()
         Me.Panel28 = New System.Windows.Forms.Panel()
-        Me.GridofRst = New GARDENIA_GRID()
+        Me.GridofRst = New AEC_GRID()
         Me.Panel48.SuspendLayout()
         Me.Panel32.SuspendLayout()
         Me.Panel25.SuspendLayout()
