@@ -243,10 +243,10 @@ Module Dsp_Msk
                 ' Traces the left edge of this layer downward in 0.01 steps. At each step
                 ' Chk_Jyobu reports how far right the structure reaches at that elevation.
                 ' Example: lv(i) = 2.00 and a bottom of 1.50 give 51 points: 2.00, 1.99 … 1.50.
-                ' The loop ends only when y_bank comes within 0.001 of ouryo, so the layer
-                ' thickness must be a whole number of 0.01 steps. y_bank is set to -9999
-                ' beforehand so the first layer always enters the loop.
-                While Math.Abs(ouryo - y_bank) > 0.001
+                ' The loop runs at least once and ends when y_bank comes within 0.001 of ouryo or
+                ' passes it, so a thickness that is not a whole number of 0.01 steps ends one
+                ' step below the bottom.
+                While PWidth = 0 OrElse y_bank - ouryo > 0.001
                     ReDim Preserve pt4(PWidth)
                     y_bank = WTN.sds.lv(i) - PWidth * 0.01
                     Chk_Jyobu(1, Tana_MLeft + tous, y_bank, 500, y_bank, y_tc)

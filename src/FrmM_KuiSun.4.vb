@@ -738,7 +738,7 @@ Partial Public Class FrmM_KuiSun
                     '鋼管杭床付け時の鋼管杭先端幅を入力する欄は非表示にする
                     GridofkuiShgn.Columns(9).Visible = False
                 Else
-                    Pnl_kui05(1).Visible = False
+                    Pnl_kui05(3).Visible = False
                     GridofkuiShgn.Columns(9).Visible = True
                 End If
 

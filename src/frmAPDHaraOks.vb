@@ -307,21 +307,19 @@ Public Class frmAPDHaraOks
             Call FILE_IO_Hrok.Get_AddHaraOKS_Data(StrAddHaraOK, openFileName)
 
             '断面性能の検証で作成したファイルデータを転換する
-            WTN.KOU.count = 0
-            ' Only active entries with a positive number are carried over; Nya is read from index
-            ' 0.
-            With WTN.Nya
-                For i = 0 To WTN.Nya.count - 1
+            WTN.HOS.count = 0
+            ' Only active entries with a positive number are carried over, as in the Load
+            ' handler; Hrs is read from index 1.
+            With WTN.Hrs
+                For i = 1 To WTN.Hrs.count
                     If .dsw(i) = 1 And .no(i) > 0 Then
-                        WTN.KOU.no(WTN.KOU.count) = .no(i)
-                        WTN.KOU.nm(WTN.KOU.count) = .nm(i)
-                        WTN.KOU.ii(WTN.KOU.count) = .ii(i)
-                        WTN.KOU.ZZ(WTN.KOU.count) = .ZZ(i)
-                        WTN.KOU.Mr(WTN.KOU.count) = .Mr(i)
-                        WTN.KOU.W(WTN.KOU.count) = .W(i)
-                        WTN.KOU.m_A(WTN.KOU.count) = .m_A(i)
-                        WTN.KOU.dsw(WTN.KOU.count) = .dsw(i)
-                        WTN.KOU.count = WTN.KOU.count + 1
+                        WTN.HOS.no(WTN.HOS.count) = .no(i)
+                        WTN.HOS.nm(WTN.HOS.count) = .nm(i)
+                        WTN.HOS.ii(WTN.HOS.count) = .ii(i)
+                        WTN.HOS.ZZ(WTN.HOS.count) = .ZZ(i)
+                        WTN.HOS.fg(WTN.HOS.count) = .fg(i)
+                        WTN.HOS.dsw(WTN.HOS.count) = .dsw(i)
+                        WTN.HOS.count = WTN.HOS.count + 1
                     End If
                 Next
             End With

@@ -367,6 +367,7 @@ Public Class frmAPDKouYaita
                         include.WTN.KOU.W(include.WTN.KOU.count) = include.WTN.Nya.W(n)
                         include.WTN.KOU.m_A(include.WTN.KOU.count) = include.WTN.Nya.m_A(n)
                         include.WTN.KOU.dsw(include.WTN.KOU.count) = include.WTN.Nya.dsw(n)
+                        include.WTN.KOU.ysw(include.WTN.KOU.count) = include.WTN.Nya.ysw(n)
                         include.WTN.KOU.count += 1
                     End If
                 Next n
