@@ -14,10 +14,6 @@ Module HaspChk
     Const RetValue3 As Long = 51736
     Const RetValue4 As Long = 4100
 
-    Public Declare Function HaspLogIn Lib "AECHSP32.DLL" (ByVal SeedCode As Integer, ByVal ProgramNum As Integer, ByVal pass1 As Integer, ByVal pass2 As Integer, ByVal RetValue1 As Integer, ByVal RetValue2 As Integer, ByVal RetValue3 As Integer, ByVal RetValue4 As Integer) As Integer
-
-    Public Declare Function HaspLogOut Lib "AECHSP32.DLL" (ByVal SeedCode As Integer, ByVal ProgramNum As Integer, ByVal pass1 As Integer, ByVal pass2 As Integer, ByVal RetValue1 As Integer, ByVal RetValue2 As Integer, ByVal RetValue3 As Integer, ByVal RetValue4 As Integer, ByVal LoginMode As Integer) As Integer
-
     Public g_NetMode As Integer
     Public g_VerUpValue As Integer
 

@@ -706,8 +706,8 @@ Module include
                 If Not IsNothing(Sdt.Samples(i).FrictionAngle) Then mfai(i) = Val(Sdt.Samples(i).FrictionAngle)
                 If Not IsNothing(Sdt.Samples(i).Cohesion_Co) Then c0(i) = Val(Sdt.Samples(i).Cohesion_Co)
                 If Not IsNothing(Sdt.Samples(i).Cohesion_Gradient_K) Then ck(i) = Val(Sdt.Samples(i).Cohesion_Gradient_K)
-                If Not IsNothing(Sdt.Samples(i).UnitWeight_Saturated) Then sgnm(i) = Val(Sdt.Samples(i).UnitWeight_Saturated)
-                If Not IsNothing(Sdt.Samples(i).UnitWeight_Wet) Then hgnm(i) = Val(Sdt.Samples(i).UnitWeight_Wet)
+                If Not IsNothing(Sdt.Samples(i).UnitWeight_Saturated) Then hgnm(i) = Val(Sdt.Samples(i).UnitWeight_Saturated)
+                If Not IsNothing(Sdt.Samples(i).UnitWeight_Wet) Then sgnm(i) = Val(Sdt.Samples(i).UnitWeight_Wet)
                 If Not IsNothing(Sdt.Samples(i).Kh_CalcMethod) Then
                     ' The text must equal one of these labels exactly, apart from case. ksw takes
                     ' 1 to 7 in the order listed.
