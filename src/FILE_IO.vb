@@ -194,5 +194,14 @@ Module FILE_IO
         End If
     End Function
 
+    ''' <summary>
+    ''' The 開く dialog's filter: every kind File_Open_SetFMenu opens, then the current kind alone.
+    ''' NDs_sw, the 任意土圧 screen switch, does not change the kinds that open.
+    ''' </summary>
+    Public Function funGetLoadFilterString(ByVal NDs_sw As Integer) As String
+        funGetLoadFilterString = "棚式係船岸 (*.tnz;*.tn5;*.tn4k;*.tn4g;*.tn3;*.tn2;*.wtn)|*.tnz;*.tn5;*.tn4k;*.tn4g;*.tn3;*.tn2;*.wtn" _
+            & "|棚式係船岸５ (*.tnz)|*.tnz"
+    End Function
+
 
 End Module

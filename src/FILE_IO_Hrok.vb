@@ -122,7 +122,7 @@ Module FILE_IO_Hrok
                 Hrs.ii(Hrs.count) = Val(Mid(line, 33, 11))
                 Hrs.ZZ(Hrs.count) = Val(Mid(line, 44, 11))
                 Hrs.fg(Hrs.count) = Val(Mid(line, 55, 11))
-                Hrs.no(Hrs.count) = Val(Mid(line, 66, 11))
+                Hrs.no(Hrs.count) = Val(Mid(line, 77, 11))
                 ' dsw = 1 marks a section as user-added, which is what SaveApdHaraOKS_ filters on.
                 Hrs.dsw(Hrs.count) = 1
             Next i

@@ -1273,4 +1273,35 @@ Partial Module FILE_IO_tn5
             Throw ex
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Packs the three working files that File_SaveData wrote into WorkPath (WTN_Data.txt,
+    ''' ApYkData.KYT, ApHsData.hos) into the project file ZipName, replacing it. SysPath, the
+    ''' program folder, is not needed for this.
+    ''' </summary>
+    Public Sub File_to_Zip(ByVal SysPath As String, ByVal WorkPath As String, ByVal ZipName As String)
+        Using fs As New FileStream(ZipName, FileMode.Create)
+            Using zip As New ZipArchive(fs, ZipArchiveMode.Create)
+                zip.CreateEntryFromFile(WorkPath & "WTN_Data.txt", "WTN_Data.txt")
+                zip.CreateEntryFromFile(WorkPath & "ApYkData.KYT", "ApYkData.KYT")
+                zip.CreateEntryFromFile(WorkPath & "ApHsData.hos", "ApHsData.hos")
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Unpacks the project file ZipName into WorkPath, which must end with a separator. A missing
+    ''' file gives the readers' message and unpacks nothing.
+    ''' </summary>
+    Public Sub Zip_to_File(ByVal SysPath As String, ByVal WorkPath As String, ByVal ZipName As String)
+        If System.IO.File.Exists(ZipName) = False Then
+            AS_MSG_BOX.AS_MSG(ZipName + "を開けません。移動または削除されている可能性があります", MsgBoxStyle.Critical, "読み込みエラー", Nothing)
+            Exit Sub
+        End If
+        Using zip As ZipArchive = ZipFile.OpenRead(ZipName)
+            For Each ent As ZipArchiveEntry In zip.Entries
+                ent.ExtractToFile(WorkPath & ent.Name, True)
+            Next
+        End Using
+    End Sub
 End Module

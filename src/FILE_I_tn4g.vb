@@ -126,6 +126,65 @@ Module FILE_I_tn4g
 
 
     End Sub
+    ''' <summary>
+    ''' Opens an older .tn4k or .tn3 file, with the return codes of OpenFile_TN4G. The header is
+    ''' the same (system version, ver_sw, then the name), but Ver_Sw is the file's own ver_sw
+    ''' instead of 10, so the readers take the branches of the layout the file was written in.
+    ''' </summary>
+    Public Function OpenFile_TN4K(ByVal fname As String) As Object
+        Dim st1 As String, s() As String
+
+        If System.IO.File.Exists(fname) = False Then
+            Call AS_MSG_BOX.AS_MSG(fname & "を開けません。" & "移動または削除されている可能性があります", _
+                    MsgBoxStyle.Critical, "読み込みエラー", Nothing)
+            OpenFile_TN4K = -1
+            Exit Function
+        End If
+
+        Try
+            Using sr As System.IO.StreamReader = New System.IO.StreamReader(fname, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                'sysver, ver_sw
+                st1 = sr.ReadLine()
+                s = st1.Split(CType(",", Char))
+                Get_Sysver.CHK_SYS_VER = Val(s(0))
+                include.Ver_Sw = CInt(Val(s(1)))
+
+                st1 = sr.ReadLine()
+                include.WTN.jk.gname = Trim(st1.Replace("""", ""))
+
+                include.WTN.jk.sw_Tz_hs = 0
+                include.WTN.kui.sw_frm_bz = 2
+                include.WTN.kui.sw_bet_bz = 2
+                include.WTN.kui.sw_ork_bz = 2
+                include.WTN.kui.sw_sij_bz = 2
+                include.WTN.kui.sw_ks_cal = 1
+
+                Read_Data1_TN4G(sr, include.WTN.jk, include.WTN.cl, include.WTN.eg,
+                    include.WTN.SFE, include.WTN.zy, include.WTN.ny,
+                    include.WTN.zfs, include.WTN.zky, include.WTN.tai, include.WTN.kui, include.WTN.ky, include.WTN.KFS, include.WTN.sji,
+                    include.WTN.kkd, include.WTN.hkd, include.WTN.nkd, include.WTN.kzh,
+                    include.WTN.sds, include.WTN.jds,
+                    include.WTN.jzd, include.WTN.jld, include.WTN.jbd, include.WTN.jkd,
+                    include.WTN.ad, include.WTN.tfs, include.WTN.rfs, include.WTN.tob)
+                Read_Data2_TN4G(sr, include.WTN.jk, include.WTN.cl, include.WTN.SFE, include.WTN.ky, include.WTN.Hrs, include.WTN.kzh, include.WTN.tob,
+                    include.WTN.gjd, include.WTN.Tzi, include.WTN.kui, include.WTN.sji, include.WTN.sds, include.WTN.tds)
+                '電気防食条件の初期化
+                include.WTN.zdb.eb_year = 0
+                include.WTN.zdb.ebsw = 1
+                include.WTN.zdb.ebp = 0.0
+
+                If include.WTN.cl.yt.calsw = 3 Then
+                    include.WTN.cl.yt.carea = 2
+                    include.WTN.kui.tos_sw = 1
+                End If
+                include.g_ActiveKIndex = 0
+            End Using
+        Catch ex As System.Exception
+            OpenFile_TN4K = 1
+            Exit Function
+        End Try
+        OpenFile_TN4K = 0
+    End Function
     '-------------------------------------
     'tn4g   sin_tn4g_rd
     '2014.1.13

@@ -228,7 +228,7 @@ Event_End:
             With OpenFileDialog1
                 .FileName = ""
 
-                .Filter = funGetLoadFilterString(NDS_screen)
+                .Filter = funGetLoadFilterString(sw_NDs)
 
                 .InitialDirectory = WTN_DPATH
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
