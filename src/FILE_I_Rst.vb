@@ -367,7 +367,7 @@ Module FILE_I_Rst
                                     c_tl.hmm(c_tl.hn, 0) = tpkei(0)
                                     c_tl.hsigm(c_tl.hn, 0) = tpkei(1)
                                     c_tl.hsigma(c_tl.hn, 0) = tpkei(2)
-                                Case "HSGm²"
+                                Case "HSGM2"
                                     strArray = Reader2.ReadLine().Split(delim)
                                     GETDAT = strArray(0)
                                     nei = 0

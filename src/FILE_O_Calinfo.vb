@@ -150,4 +150,51 @@ Module FILE_O_Calinfo
 
     End Sub
 
+    ' *********************************************************************************************
+    '   計算用データ保存（計算プログラムの入力）
+    '   CAL_INP.DAT は CAL_FILE.DAT と同じ形式。呼び出し側で c_case(2) を調整した後に書く。
+    '   SW_HIKAE はタイ材・腹起こし材の有無（jk.sw_Tz_hs　0:有り）
+    '   PARAM:  なし
+    '   RETURN:  なし
+    ' *********************************************************************************************
+    Public Sub Put_Cal()
+
+        Dim wrioch As String
+
+        ChDrive(WTN_PATH)
+        ChDir(WTN_PATH)
+
+        Call FILE_IO_tn5.SaveFile_TN5("CAL_INP.DAT")
+
+        '保存先のファイルパス
+        Dim WTNFilePath As String = WTN_PATH & "\" & "SW_HIKAE"
+        Try
+            Using msg As New System.IO.StreamWriter(WTNFilePath, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                wrioch = StrTool.ValToStr(WTN.jk.sw_Tz_hs, "0", 11) & "     $タイ材・腹起こし材の有無  0:有り"
+                msg.WriteLine(wrioch)
+            End Using
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    ' *********************************************************************************************
+    '   計算の経過を記録（CAL_LOG.TXT に時刻と共に追記）
+    '   PARAM:Moji     I   経過
+    '   RETURN:  なし
+    ' *********************************************************************************************
+    Public Sub Chk_Save_File(ByVal Moji As String)
+
+        Dim WTNFilePath As String = WTN_PATH & "\" & "CAL_LOG.TXT"
+        Try
+            Using msg As New System.IO.StreamWriter(WTNFilePath, True, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                msg.WriteLine(Format(Date.Now, "yyyy/MM/dd HH:mm:ss") & " " & Moji)
+            End Using
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
 End Module
