@@ -4,10 +4,6 @@ Option Explicit On
 Imports System.Runtime.InteropServices
 
 Module Msg_List
-    <DllImport("shell32.dll", EntryPoint:="FindExecutable")>
-    Private Function FindExecutable(ByVal lpFile As String, ByVal lpDirectory As String, ByVal lpResult As System.Text.StringBuilder) As Integer
-    End Function
-
     Public HlpPathM As String
     Public HlpPathN As String
     Public HlpNm(,) As String

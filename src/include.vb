@@ -1690,12 +1690,6 @@ Module include
 
     Public sw_NDs As Integer
     Public sw_BbrH_cl As Integer
-    Public Declare Function GetDesktopWindow Lib "user32" () As Integer
-    ''' <summary>
-    ''' The ANSI entry point is used, so the string arguments are marshalled in the system code
-    ''' page.
-    ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Int32, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Int32) As Int32
 
     Public BlkName As String
     Public ButtonSw As Integer
