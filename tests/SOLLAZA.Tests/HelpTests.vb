@@ -1,0 +1,69 @@
+Public Class HelpTests
+    Const Lic As String = "Software\AEC Applications\AECLicense2"
+
+    ''' <summary>
+    ''' The address the help viewer stand-in was started with, read from its log in its folder;
+    ''' that viewer is then closed.
+    ''' </summary>
+    Private Shared Function ViewerAddress(log As String) As String
+        For i = 1 To 300
+            If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).EndsWith(vbLf) Then
+                Dim line = IO.File.ReadAllLines(log)(0).Split(vbTab(0))
+                Process.GetProcessById(CInt(line(1))).Kill()
+                Return line(0)
+            End If
+            Threading.Thread.Sleep(100)
+        Next
+        Throw New TimeoutException("the help viewer did not start")
+    End Function
+
+    Private Shared Function ViewerLog() As String
+        Dim log = IO.Path.Combine(IO.Path.GetDirectoryName(OnUi(Function() Msg_List.HlpEXE)), "HelpViewer.log")
+        IO.File.Delete(log)
+        Return log
+    End Function
+
+    <Fact>
+    Public Sub BasicConditionsHelpButtonOpensItsManualPageInTheViewer()
+        Dim log = ViewerLog()
+        OnUi(Sub() Global.SOLLAZA.My.MyProject.Forms.frmMain.Bt_Help000.PerformClick())
+        Assert.EndsWith("操作説明.pdf#page=20", ViewerAddress(log))
+    End Sub
+
+    <Fact>
+    Public Sub HelpMenuManualOpensThePdfInTheViewer()
+        Dim log = ViewerLog()
+        Dim shown = Seen.Count
+        OnUi(Sub() Global.SOLLAZA.My.MyProject.Forms.frmMain.MenuItem_HelpM.PerformClick())
+        Assert.Equal(OnUi(Function() IO.Path.Combine(WTN_PATH, "操作説明.pdf")), ViewerAddress(log))
+        Assert.Equal(shown, Seen.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationIsStoredWhereTheStartReadsIt()
+        Dim kept = {GetRegValue(Lic, "NAME"), GetRegValue(Lic & "\wtn_win", "UID"), GetRegValue(Lic & "\wtn_win", "PKEY"), GetRegValue(Lic, "PCNO")}
+        Try
+            Harness.Handler = Function(f)
+                                  Dim about = TryCast(f, frmAbout)
+                                  If about Is Nothing Then Return False
+                                  about.TxtName.Text = "試験 太郎"
+                                  about.TxtUID.Text = "U0123"
+                                  about.TxtPKEY.Text = "pass"
+                                  about.TxtPCNO.Text = "2"
+                                  about.Regist_Button.PerformClick()
+                                  Return True
+                              End Function
+            OnUi(Sub() Global.SOLLAZA.My.MyProject.Forms.frmMain.MenuItem_HelpV.PerformClick())
+            Assert.Equal("試験 太郎", GetRegValue(Lic, "NAME"))
+            Assert.Equal("U0123", GetRegValue(Lic & "\wtn_win", "UID"))
+            Assert.Equal("pass", GetRegValue(Lic & "\wtn_win", "PKEY"))
+            Assert.Equal("2", GetRegValue(Lic, "PCNO"))
+        Finally
+            Harness.Handler = Nothing
+            SetRegValue(Lic, "NAME", If(kept(0), ""))
+            SetRegValue(Lic & "\wtn_win", "UID", If(kept(1), ""))
+            SetRegValue(Lic & "\wtn_win", "PKEY", If(kept(2), ""))
+            SetRegValue(Lic, "PCNO", If(kept(3), ""))
+        End Try
+    End Sub
+End Class
