@@ -14,13 +14,12 @@
 '   PRNGKN  print file PRNGKN.PDT (piles)
 '   TRLPRN  print file TRLPRN.PDT (every section tried)
 ' It runs in the program folder (the current folder), reads CAL_INP.DAT (written by Put_Cal in
-' the layout of FILE_IO_tn5.4.vb), SW_HIKAE and the section catalogues there, writes its files in
-' the layouts FILE_I_Rst.vb reads, and exits 0; 1 when the input cannot be read.
+' the layout of FILE_IO_tn5.4.vb) and the section catalogues there, writes its files in the
+' layouts FILE_I_Rst.vb reads, and exits 0; 1 when the input cannot be read.
 Module Engine
 
     Private ReadOnly SJIS As Text.Encoding = Text.Encoding.GetEncoding("Shift-JIS")
     Private ReadOnly Inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
-    Private ReadOnly CaseName() As String = {"常時", "地震時", "津波時"}
 
     Function Main() As Integer
         Dim stepName As String = UCase(Path.GetFileNameWithoutExtension(Reflection.Assembly.GetEntryAssembly().Location))
@@ -54,7 +53,7 @@ Module Engine
     Private Class Trial
         Public Name As String
         Public Z As Double          ' section modulus (cm3), or tie diameter (mm)
-        Public A As Double          ' tie area (mm2) or capacity (kN)
+        Public A As Double          ' tie area (mm2)
         Public M(2) As Double       ' moment (kN·m) or tie force (kN)
         Public S(2) As Double       ' stress (N/mm2) or force (kN)
         Public Sa(2) As Double      ' allowable
@@ -64,11 +63,11 @@ Module Engine
     Private Class Pile
         Public Kind As Integer      ' 0 pipe, 1 H-section, 2 given I
         Public D, T, B, Tw, Tf As Double
-        Public Dist, Length, Beta, Grade, Count As Double
+        Public Length, Beta, Grade, Count As Double
         Public A, I, Z As Double    ' mm2, mm4, mm3
         Public EmbL, EmbH, EmbHt As Double
         Public N(2), H(2), M(2), Sig(2), SigA(2) As Double
-        Public Ra(2), Pa(2), Delta(2) As Double
+        Public Ra(2), Pa(2), Delta(2) As Double    ' kN, kN, cm
     End Class
 
     Private Class Design
@@ -77,12 +76,13 @@ Module Engine
         Public Gname As String
         Public Kijun, Ktcase, SwHikae, YitSw, TaiSw, TirddSw, KuiCal, HSw As Integer
         Public CCase(2) As Integer
-        Public YtTnb, TzTnb, TnTnb, TnTei, TnHaba, KtLvl, HktzLen, Wg, Hwl, Lwl As Double
+        Public YtTnb, TnTnb, TnTei, TnHaba, KtLvl, HktzLen, Wg, Hwl, Lwl As Double
         Public Q(2), Kh(2), P(2), Tline(2) As Double
         Public Sig28, Snd, Ydist, Mrm, Teigen, Tdist, Tkaku, Kdist, Yng As Double
         Public WallSa(2), PileSaBase(2) As Double
         Public Gamma, Phi, Nval As Double
         Public NegFric As Integer
+        Public Kntsw() As Double
         Public Height, Free As Double
         Public Walls As New List(Of Trial), Ties As New List(Of Trial), Wales As New List(Of Trial)
         Public Anchor As Trial
@@ -136,7 +136,6 @@ Module Engine
                 CCase(k) = CInt(Num("検討の有無"))
             Next
             YtTnb = Num("矢板の天端高")
-            TzTnb = Num("タイ材取付高")
             TnTnb = Num("棚天端高")
             TnTei = Num("棚底版高")
             TnHaba = Num("棚底版幅")
@@ -213,10 +212,13 @@ Module Engine
                     If g > 0 Then Gamma = g
                     If f > 0 Then Phi = f
                 End If
-                If Num("負の周面摩擦SW") <> 0 Then NegFric = 1
+                ' 2 and 4 take negative skin friction; 3 is the bearing layer, the last one.
+                Dim fsw As Double = Num("負の周面摩擦SW")
+                If fsw = 2 OrElse fsw = 4 Then NegFric = 1
                 Nval = Num("Ｎ値(回)")
             Next
             If Nval <= 0 Then Nval = 10
+            Kntsw = Nums("杭頭部の結合計算")
 
             '--- loads per case: active earth pressure resultant on the wall per metre
             Height = Math.Max(YtTnb - KtLvl, 1.0)
@@ -258,11 +260,12 @@ Module Engine
                 For k = 0 To 2
                     tf(k) = Tline(k) * Tdist / Math.Cos(Tkaku * Math.PI / 180)
                 Next
-                Dim grade As Double = Grade_Number(Tie_Grade())
+                ' The tensile strength in the grade's name: SS400 gives 400, 高張力690 gives 690.
+                Dim grade As Double = First_Num(Tie_Grade())
                 Ties = Try_Sections(Tie_Catalogue(tieList),
                                     Function(t, c) tf(c),
                                     Function(t, c) If(TaiSw = 1, tf(c) * 1000 / t.A, tf(c)),
-                                    Function(t, c) If(TaiSw = 1, grade * 0.25 * If(c = 0, 1, 1.5), t.A * If(c = 0, 1, 1.5)),
+                                    Function(t, c) grade * 0.25 * If(c = 0, 1, 1.5) * If(TaiSw = 1, 1, t.A / 1000),
                                     Function() Required_Tie(tf, grade))
                 Dim rm(2) As Double
                 For k = 0 To 2
@@ -302,7 +305,7 @@ Module Engine
                     pl.Ra(k) = 300 * Nval * ap / If(k = 0, 2.5, 1.5)
                     pl.Pa(k) = 2 * Nval * u * le / If(k = 0, 3, 2.5)
                     Dim e As Double = If(Yng > 0, Yng, 200) * 1000
-                    pl.Delta(k) = pl.H(k) * 1000 * (Free * 1000) ^ 3 / (12 * e * pl.I)
+                    pl.Delta(k) = pl.H(k) * 1000 * (Free * 1000) ^ 3 / (12 * e * pl.I) / 10   ' cm
                 Next
             Next
         End Sub
@@ -312,7 +315,6 @@ Module Engine
                 Dim n As Integer = CInt(Num(Choose(kind + 1, "鋼管杭数", "Ｈ形鋼数", "任意杭数")))
                 For j As Integer = 1 To n
                     Dim pl As New Pile With {.Kind = kind}
-                    pl.Dist = Num("棚前面からの距離")
                     pl.Length = Num("杭長")
                     Select Case kind
                         Case 0
@@ -380,7 +382,7 @@ Module Engine
                 If CCase(k) <> 0 Then a = Math.Max(a, tf(k) * 1000 / (grade * 0.25 * If(k = 0, 1, 1.5)))
             Next
             Dim d As Double = Math.Ceiling(Math.Sqrt(4 * a / Math.PI))
-            Return New Trial With {.Name = Tie_Name(), .Z = d, .A = If(TaiSw = 1, Math.PI * d ^ 2 / 4, Math.Max(a, 1))}
+            Return New Trial With {.Name = Tie_Name(), .Z = d, .A = Math.PI * d ^ 2 / 4}
         End Function
 
         ' Tries the candidates from the smallest up and stops at the first that passes every
@@ -434,13 +436,20 @@ Module Engine
         End Function
 
         ' Sheet piles chosen in the design, by their numbers in YAITA.D01-D07 and KOUYAITA.APD.
+        ' With none chosen, every section of the wall's kind, by the kinds FILE_IO_Yaita.vb gives
+        ' the files (YAITA.D03 Z, YAITA.D05 hat, the others U).
         Function Wall_Catalogue(kyno As List(Of Integer), ayno As List(Of Integer)) As List(Of Trial)
             Dim r As New List(Of Trial)
             Dim cat As New Dictionary(Of Integer, Trial)
+            Dim kind() As Integer = If(YitSw = 2, {3}, If(YitSw = 10, {5}, {1, 2, 4, 6, 7}))
             For f As Integer = 1 To 7
                 For Each rec As String In Lines("YAITA.D0" & f)
                     Dim sp() As String = rec.Split(","c)
-                    If Left(rec, 1) <> "#" AndAlso sp.Length > 2 Then cat(CInt(Val(sp(0)))) = New Trial With {.Name = sp(1).Trim(""""c, " "c), .Z = Val(sp(2))}
+                    If Left(rec, 1) <> "#" AndAlso sp.Length > 2 Then
+                        Dim t As New Trial With {.Name = sp(1).Trim(""""c, " "c), .Z = Val(sp(2))}
+                        cat(CInt(Val(sp(0)))) = t
+                        If kyno.Count = 0 AndAlso ayno.Count = 0 AndAlso kind.Contains(f) Then r.Add(t)
+                    End If
                 Next
             Next
             For Each no As Integer In kyno
@@ -455,8 +464,8 @@ Module Engine
         End Function
 
         ' Ties of the chosen kind: TIRDD.DAT (rods), TIBL.DAT, TIKBL.DAT, TIROP.DAT, read as
-        ' FILE_I_Taizai.vb reads them. A rod's diameter is the first number of its name; another
-        ' tie's capacity (kN) is the largest number on its line.
+        ' FILE_I_Taizai.vb reads them; the diameter is the first number of the name. A rod is
+        ' checked by stress, another tie by force against its area at the same allowable stress.
         Function Tie_Catalogue(lists() As List(Of Integer)) As List(Of Trial)
             Dim r As New List(Of Trial)
             If TaiSw < 1 OrElse TaiSw > 4 Then Return r
@@ -468,14 +477,9 @@ Module Engine
             For j As Integer = 1 To cnt
                 If head + 1 + j >= f.Length Then Exit For
                 If sel IsNot Nothing AndAlso Not sel.Contains(j) Then Continue For
-                Dim buf As String = f(head + 1 + j)
-                If TaiSw = 1 Then
-                    Dim d As Double = First_Num(Mid(buf, 14))
-                    If d > 0 Then r.Add(New Trial With {.Name = Tie_Grade(), .Z = d, .A = Math.PI * d ^ 2 / 4})
-                Else
-                    Dim c As Double = Split_Nums(Mid(buf, 8)).DefaultIfEmpty(0).Max()
-                    If c > 0 Then r.Add(New Trial With {.Name = Trim(Left(buf, 7)), .A = c})
-                End If
+                Dim nm As String = If(TaiSw = 1, Trim(Mid(f(head + 1 + j), 14)), Trim(Left(f(head + 1 + j), 7)))
+                Dim d As Double = First_Num(nm)
+                If d > 0 Then r.Add(New Trial With {.Name = If(TaiSw = 1, Tie_Grade(), nm), .Z = d, .A = Math.PI * d ^ 2 / 4})
             Next
             Return r
         End Function
@@ -631,7 +635,7 @@ Module Engine
             Dim fc As Double = If(d.Sig28 > 0, d.Sig28, 24)
             Dim bear As Double = 0.3 * fc
             Dim shear As Double = fc / 27
-            If d.Ktcase <> 1 Then w.WriteLine("1 1 1 " & If(d.HSw = 1, 1, 0))
+            If d.Ktcase <> 1 Then w.WriteLine(String.Join(" ", d.Kntsw.Take(4).Select(Function(x) CInt(x).ToString())))
             For j As Integer = 0 To n - 1
                 Dim pl As Pile = d.Piles(j)
                 Dim ends As Integer = If(d.HSw = 1 AndAlso (j = 0 OrElse j = n - 1), 1, 0)
@@ -686,9 +690,15 @@ Module Engine
         w.WriteLine()
     End Sub
 
+    ' The cases as the result window names them.
+    Private Function CaseName(d As Design, k As Integer) As String
+        If d.Kijun = 3 Then Return Choose(k + 1, "永続状態", "L1地震動", "津波時")
+        Return Choose(k + 1, "常時", "地震時", "津波時")
+    End Function
+
     Private Sub Rows(w As StreamWriter, d As Design, t As Trial, unit As String)
         For k As Integer = 0 To 2
-            If d.CCase(k) <> 0 Then w.WriteLine("  " & CaseName(k) & "  " & Format(t.S(k), "0.0") & " / " & Format(t.Sa(k), "0.0") & " " & unit & "  " & Judge(t.S(k) <= t.Sa(k)))
+            If d.CCase(k) <> 0 Then w.WriteLine("  " & CaseName(d, k) & "  " & Format(t.S(k), "0.0") & " / " & Format(t.Sa(k), "0.0") & " " & unit & "  " & Judge(t.S(k) <= t.Sa(k)))
         Next
     End Sub
 
@@ -701,7 +711,7 @@ Module Engine
             w.WriteLine("  根入れ長 " & Format(d.Embed(0), "0.000") & " m   施工根入れ長 " & Format(d.Embed(3), "0.000") & " m")
             If d.SwHikae = 0 Then
                 t = d.Ties.Last()
-                w.WriteLine("タイ材：" & t.Name & If(d.TaiSw = 1, "  径 " & Format(t.Z, "0") & " mm", ""))
+                w.WriteLine("タイ材：" & t.Name & "  径 " & Format(t.Z, "0") & " mm")
                 Rows(w, d, t, If(d.TaiSw = 1, "N/mm2", "kN"))
                 t = d.Wales.Last()
                 w.WriteLine("腹起こし材：" & t.Name)
@@ -720,7 +730,7 @@ Module Engine
                 w.WriteLine("杭" & (j + 1) & "列目：" & d.Pile_Name(pl) & "  杭長 " & Format(pl.Length, "0.000") & " m")
                 For k As Integer = 0 To 2
                     If d.CCase(k) <> 0 Then
-                        w.WriteLine("  " & CaseName(k) & "  軸力 " & Format(pl.N(k), "0.0") & " kN  水平力 " & Format(pl.H(k), "0.0") & " kN  応力 " &
+                        w.WriteLine("  " & CaseName(d, k) & "  軸力 " & Format(pl.N(k), "0.0") & " kN  水平力 " & Format(pl.H(k), "0.0") & " kN  応力 " &
                                     Format(pl.Sig(k), "0.0") & " / " & Format(pl.SigA(k), "0.0") & " N/mm2  " & Judge(pl.Sig(k) <= pl.SigA(k)))
                     End If
                 Next
@@ -731,10 +741,14 @@ Module Engine
     Private Sub Write_TrlPrn(d As Design)
         Using w As New StreamWriter("TRLPRN.PDT", False, SJIS)
             Head(w, d, "断面の試算")
-            For Each g In {Tuple.Create("前面矢板", d.Walls), Tuple.Create("タイ材", d.Ties), Tuple.Create("腹起こし材", d.Wales)}
-                For Each t As Trial In g.Item2
-                    w.WriteLine(g.Item1 & "：" & t.Name & "  " & Judge(t.Ok))
-                Next
+            For Each t As Trial In d.Walls
+                w.WriteLine("前面矢板：" & t.Name & "  " & Judge(t.Ok))
+            Next
+            For Each t As Trial In d.Ties
+                w.WriteLine("タイ材：" & t.Name & " φ" & Format(t.Z, "0") & "  " & Judge(t.Ok))
+            Next
+            For Each t As Trial In d.Wales
+                w.WriteLine("腹起こし材：" & t.Name & "  " & Judge(t.Ok))
             Next
         End Using
     End Sub
@@ -751,11 +765,6 @@ Module Engine
 
     Private Function First_Num(s As String) As Double
         Return Split_Nums(s).DefaultIfEmpty(0).First()
-    End Function
-
-    ' The tensile strength in a grade's name: SS400 gives 400, 高張力690 gives 690.
-    Private Function Grade_Number(s As String) As Double
-        Return First_Num(s)
     End Function
 
 End Module

@@ -11,8 +11,11 @@ Module ReportViewer
         Dim txt As New TextBox With {.Dock = DockStyle.Fill, .Multiline = True, .WordWrap = False,
                                      .ScrollBars = ScrollBars.Both, .ReadOnly = args.Contains("/NotEdit")}
         Dim lst As New ListBox With {.Dock = DockStyle.Left, .Width = 200}
+        Dim btn As New Button With {.Dock = DockStyle.Bottom, .Text = "閉じる"}
         frm.Controls.Add(txt)
         frm.Controls.Add(lst)
+        frm.Controls.Add(btn)
+        AddHandler btn.Click, Sub() frm.Close()
         frm.ActiveControl = lst
         AddHandler lst.SelectedIndexChanged, Sub() txt.Text = File.ReadAllText(CStr(lst.SelectedItem), sjis)
         If args.Contains("/PDTOPEN") Then
