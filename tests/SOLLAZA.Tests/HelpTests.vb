@@ -17,6 +17,13 @@ Public Class HelpTests
         Throw New TimeoutException("the help viewer did not start")
     End Function
 
+    ''' <summary>Puts back a registry value as it was before a test, removing it where there was none.</summary>
+    Private Shared Sub Restore(key As String, name As String, value As String)
+        Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(key)
+            If value Is Nothing Then k.DeleteValue(name, False) Else k.SetValue(name, value)
+        End Using
+    End Sub
+
     Private Shared Function ViewerLog() As String
         Dim log = IO.Path.Combine(IO.Path.GetDirectoryName(OnUi(Function() Msg_List.HlpEXE)), "HelpViewer.log")
         IO.File.Delete(log)
@@ -60,10 +67,10 @@ Public Class HelpTests
             Assert.Equal("2", GetRegValue(Lic, "PCNO"))
         Finally
             Harness.Handler = Nothing
-            SetRegValue(Lic, "NAME", If(kept(0), ""))
-            SetRegValue(Lic & "\wtn_win", "UID", If(kept(1), ""))
-            SetRegValue(Lic & "\wtn_win", "PKEY", If(kept(2), ""))
-            SetRegValue(Lic, "PCNO", If(kept(3), ""))
+            Restore(Lic, "NAME", kept(0))
+            Restore(Lic & "\wtn_win", "UID", kept(1))
+            Restore(Lic & "\wtn_win", "PKEY", kept(2))
+            Restore(Lic, "PCNO", kept(3))
         End Try
     End Sub
 End Class
