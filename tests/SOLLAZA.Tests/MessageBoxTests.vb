@@ -16,6 +16,7 @@ Public Class MessageBoxTests
     <Fact>
     Public Sub PileSoilCopyHappensOnlyWhenAnsweredYes()
         OnUi(Sub()
+                 Dim main = Global.SOLLAZA.My.MyProject.Forms.frmMain
                  Dim dos = Global.SOLLAZA.My.MyProject.Forms.FrmM_DosJkn
                  ' Two pile rows with their own soil layers (杭毎に土層定数を設定する on).
                  WTN.kzh.count = 2
@@ -23,7 +24,7 @@ Public Class MessageBoxTests
                  WTN.jk.m_KuiDFlag = 1
                  WTN.tds(0).count = 1 : WTN.tds(0).lv(0) = 3.0
                  WTN.tds(1).count = 1 : WTN.tds(1).lv(0) = -8.0
-                 Global.SOLLAZA.My.MyProject.Forms.frmMain.MenuItem_Input007.PerformClick()
+                 main.MenuItem_Input007.PerformClick()
                  dos.Tab_C007.SelectedTab = dos.Tab_P702
                  Try
                      Handler = Click("No")
@@ -34,6 +35,7 @@ Public Class MessageBoxTests
                      Assert.Equal(3.0, WTN.tds(1).lv(0))
                  Finally
                      Handler = Nothing
+                     main.MenuItem_New.PerformClick()
                  End Try
              End Sub)
         Assert.Equal(2, Seen.Where(Function(s) s.StartsWith("データのコピー")).Count())
