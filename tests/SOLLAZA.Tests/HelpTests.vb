@@ -33,7 +33,10 @@ Public Class HelpTests
     <Fact>
     Public Sub BasicConditionsHelpButtonOpensItsManualPageInTheViewer()
         Dim log = ViewerLog()
-        OnUi(Sub() Global.SOLLAZA.My.MyProject.Forms.frmMain.Bt_Help000.PerformClick())
+        OnUi(Sub()
+                 Global.SOLLAZA.My.MyProject.Forms.frmMain.Tool_Bt00.Checked = True
+                 Global.SOLLAZA.My.MyProject.Forms.frmMain.Bt_Help000.PerformClick()
+             End Sub)
         Assert.EndsWith("操作説明.pdf#page=20", ViewerAddress(log))
     End Sub
 
