@@ -192,11 +192,10 @@ Public Class GARDENIA_GRID
         MyBase.OnCellValueChanged(e)
     End Sub
 
-    ' Mono makes the form's BindingContext when a combo cell first binds its list, and the grid
-    ' then ends the edit it is starting; made here, before the edit, it ends nothing.
-    Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
-        If BindingContext Is Nothing Then BindingContext = New BindingContext()
-        MyBase.OnCellBeginEdit(e)
+    ' The grid binds no data. Mono rebinds it all the same when the form's BindingContext is
+    ' made, as a combo cell's first edit does, which ends that edit and moves to the top row.
+    Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+        If DataSource IsNot Nothing Then MyBase.OnBindingContextChanged(e)
     End Sub
 
     ' The edited value takes the column's number format before the form's CellEndEdit sees it.
