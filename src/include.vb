@@ -706,8 +706,8 @@ Module include
                 If Not IsNothing(Sdt.Samples(i).FrictionAngle) Then mfai(i) = Val(Sdt.Samples(i).FrictionAngle)
                 If Not IsNothing(Sdt.Samples(i).Cohesion_Co) Then c0(i) = Val(Sdt.Samples(i).Cohesion_Co)
                 If Not IsNothing(Sdt.Samples(i).Cohesion_Gradient_K) Then ck(i) = Val(Sdt.Samples(i).Cohesion_Gradient_K)
-                If Not IsNothing(Sdt.Samples(i).UnitWeight_Saturated) Then sgnm(i) = Val(Sdt.Samples(i).UnitWeight_Saturated)
-                If Not IsNothing(Sdt.Samples(i).UnitWeight_Wet) Then hgnm(i) = Val(Sdt.Samples(i).UnitWeight_Wet)
+                If Not IsNothing(Sdt.Samples(i).UnitWeight_Saturated) Then hgnm(i) = Val(Sdt.Samples(i).UnitWeight_Saturated)
+                If Not IsNothing(Sdt.Samples(i).UnitWeight_Wet) Then sgnm(i) = Val(Sdt.Samples(i).UnitWeight_Wet)
                 If Not IsNothing(Sdt.Samples(i).Kh_CalcMethod) Then
                     ' The text must equal one of these labels exactly, apart from case. ksw takes
                     ' 1 to 7 in the order listed.
@@ -1690,12 +1690,6 @@ Module include
 
     Public sw_NDs As Integer
     Public sw_BbrH_cl As Integer
-    Public Declare Function GetDesktopWindow Lib "user32" () As Integer
-    ''' <summary>
-    ''' The ANSI entry point is used, so the string arguments are marshalled in the system code
-    ''' page.
-    ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Int32, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Int32) As Int32
 
     Public BlkName As String
     Public ButtonSw As Integer
