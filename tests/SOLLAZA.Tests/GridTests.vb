@@ -135,7 +135,8 @@ Public Class GridTests
                   End Function
         Try
             OnUi(Sub()
-                     ' A new dialog each time, whose Load reads the design afresh.
+                     ' A new dialog each time (the last one is left closed but undisposed), whose
+                     ' Load reads the design afresh.
                      Forms().frm_Jyobu_xy = Nothing
                      Main().MenuItem_New.PerformClick()
                      Main().Tool_Bt02.Checked = True
@@ -143,6 +144,7 @@ Public Class GridTests
                  End Sub)
         Finally
             Handler = Nothing
+            OnUi(Sub() Forms().frm_Jyobu_xy = Nothing)
         End Try
     End Sub
 
