@@ -983,6 +983,9 @@ Exit_Button_Down:
         my = pd.ky - (Mouse_YPos - pd.Gy) / pd.scl
 
         stb2.Text = "(X= " & Format(mx, "0.00") & " ,Y= " & Format(my, "0.00") & " )"
+        ' Mono sends the wheel to the focused control only, so the picture takes the focus under
+        ' the cursor, as the wheel reaches it on Windows.
+        Pic_Jyobu.Focus()
 
         ' While an overlay is active, each move redraws the whole picture and draws the overlay on
         ' top, which removes the previous overlay.

@@ -243,6 +243,8 @@ Public Class FrmM_MskDat
         knx = pd.kx + (e.X - pd.Gx) / pd.scl
         kny = pd.ky - (e.Y - pd.Gy) / pd.scl
         stb2.Text = "(X= " & Format(knx, "0.00") & " ,Y= " & Format(kny, "0.00") & " )"
+        ' As on the 上部工 page: the wheel reaches the picture only while it has the focus.
+        Pic_Msk.Focus()
 
         ' Coordinates above are shown even when no zoom mode is active.
         If DspModeSw = 0 Then Exit Sub

@@ -69,6 +69,7 @@ Public Class frm_Jyobu_gnm
         Ganma(2) = Val(Txt_gnm03.Text)
         ButtonSw = 0
         Enabled = False
+        DialogResult = DialogResult.OK
         Me.Dispose()
 
     End Sub
@@ -76,6 +77,7 @@ Public Class frm_Jyobu_gnm
     Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Cancel.Click
         ButtonSw = 1
         Enabled = False
+        DialogResult = DialogResult.Cancel
         Me.Dispose()
     End Sub
 

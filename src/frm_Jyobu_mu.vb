@@ -19,6 +19,7 @@ Public Class frm_Jyobu_mu
 
         ButtonSw = 0
         Enabled = False
+        DialogResult = DialogResult.OK
         Me.Dispose()
 
     End Sub
@@ -26,6 +27,7 @@ Public Class frm_Jyobu_mu
     Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Cancel.Click
         ButtonSw = 1
         Enabled = False
+        DialogResult = DialogResult.Cancel
         Me.Dispose()
     End Sub
 

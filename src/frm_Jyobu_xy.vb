@@ -496,6 +496,7 @@ Public Class frm_Jyobu_xy
         Call Disp_Jyobu(FrmM_JbkDat.Pic_Jyobu, FrmM_JbkDat.Grp_Jyobu, WTN.jzd, WTN.jld, WTN.jbd, WTN.jkd, WTN.jk)
         FrmM_JbkDat.Pic_Jyobu.Refresh()
         Me.Enabled = False
+        Me.DialogResult = DialogResult.OK
         Me.Dispose()
     End Sub
 
@@ -509,6 +510,7 @@ Public Class frm_Jyobu_xy
         Call Disp_Jyobu(FrmM_JbkDat.Pic_Jyobu, FrmM_JbkDat.Grp_Jyobu, WTN.jzd, WTN.jld, WTN.jbd, WTN.jkd, WTN.jk)
         FrmM_JbkDat.Pic_Jyobu.Refresh()
         Me.Enabled = False
+        Me.DialogResult = DialogResult.Cancel
         Me.Dispose()
     End Sub
 

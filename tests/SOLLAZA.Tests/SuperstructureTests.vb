@@ -1,0 +1,189 @@
+Imports System.Reflection
+
+''' <summary>
+''' The 上部工 editor worked by mouse on the new design's section (points 1-4 at (0,3), (10,3),
+''' (10,1), (0,1), lines 1-2, 2-3, 3-4, 4-1, block A "棚" numbered at (5,2), check point 1 on
+''' point 4), the 模式図 page and the 任意土圧 diagram.
+''' </summary>
+Public Class SuperstructureTests
+    Private Shared ReadOnly Main As Func(Of frmMain) = Function() Global.SOLLAZA.My.MyProject.Forms.frmMain
+    Private Shared ReadOnly Page As Func(Of FrmM_JbkDat) = Function() Global.SOLLAZA.My.MyProject.Forms.FrmM_JbkDat
+
+    Private Shared Sub NewDesignOnThePage()
+        Main().MenuItem_New.PerformClick()
+        Main().Tool_Bt02.Checked = True
+    End Sub
+
+    ''' <summary>A click on the drawing at model point (x, y), through the picture's own mapping.</summary>
+    Private Shared Sub Click(x As Double, y As Double, Optional b As MouseButtons = MouseButtons.Left)
+        Dim e As New MouseEventArgs(b, 1, CInt(pd.Gx + (x - pd.kx) * pd.scl), CInt(pd.Gy - (y - pd.ky) * pd.scl), 0)
+        For Each m In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(m, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Page().Pic_Jyobu, {e})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LineAddedByMouseTakesTheLowestFreeNumberAndDeletingOneMarksItAndItsBlock()
+        OnUi(Sub()
+                 NewDesignOnThePage()
+                 Page().Btn0202_DelLine.PerformClick()
+                 Click(5, 3)
+                 Click(5, 3, MouseButtons.Right)
+                 With WTN
+                     Assert.Equal({-999, 2, 3, 4}, .jld.no.Take(.jld.count))
+                     Assert.Equal(-999, .jbd.no(0))
+                 End With
+
+                 Page().Btn0201_AddLine.PerformClick()
+                 Click(10, 3)
+                 Click(0, 3)
+                 Click(0, 0, MouseButtons.Right)
+                 Click(0, 0, MouseButtons.Right)
+                 With WTN.jld
+                     Assert.Equal({1, 2, 3, 4}, .no.Take(.count))
+                     Assert.Equal({1, 0}, { .sno(0), .eno(0)})
+                 End With
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BlockWithATakenNameIsRefusedAndADeletedOneIsOnlyMarked()
+        Dim names As New Queue(Of String)({"棚", "B"})
+        Handler = Function(f)
+                      If TypeOf f IsNot frm_Jyobu_gnm Then Return False
+                      Dim g = DirectCast(f, frm_Jyobu_gnm)
+                      g.Txt_gnm00.Text = names.Dequeue()
+                      g.Txt_gnm01.Text = "24.5"
+                      g.Txt_gnm02.Text = "14.5"
+                      g.Txt_gnm03.Text = "25"
+                      ' Posted, so that the refusal's message box opens outside the harness's tick
+                      ' and is answered by it.
+                      g.BeginInvoke(Sub()
+                                        g.Btn_OK.PerformClick()
+                                        If Not g.IsDisposed Then g.Btn_Cancel.PerformClick()
+                                    End Sub)
+                      Return True
+                  End Function
+        Try
+            OnUi(Sub()
+                     NewDesignOnThePage()
+                     Page().Btn0203_AddBlock.PerformClick()
+                     ' The outline is taken from the line nearest the click, then the number goes
+                     ' where the second click is.
+                     Click(5, 2.9)
+                     Click(3, 2)
+                     Assert.Equal(1, WTN.jbd.count)
+                     Click(5, 2.9)
+                     Click(3, 2)
+                     With WTN.jbd
+                         Assert.Equal({1, 2}, .no.Take(.count))
+                         Assert.Equal("B", .bname(1))
+                         Assert.Equal({24.5, 14.5, 25.0}, { .gnm(1, 0), .gnm(1, 1), .gnm(1, 2)})
+                         ' The outline starts and ends at its lowest left point, point 4.
+                         Assert.Equal({3, 0, 1, 2, 3}, Enumerable.Range(0, .xycount(1)).Select(Function(i) .xyno(1, i)))
+                     End With
+                     Assert.True(Main().Enabled)
+
+                     Page().Btn0204_DelBlock.PerformClick()
+                     Click(5, 2)
+                     Click(5, 2)
+                     Assert.Equal({-999, 2}, WTN.jbd.no.Take(2))
+                     Assert.Equal(0, WTN.jkd.bcount(0))
+                 End Sub)
+        Finally
+            Handler = Nothing
+        End Try
+        Assert.Contains(Seen, Function(s) s.Contains("指定したブロック名称は既に他ブロックで設定されています."))
+    End Sub
+
+    <Fact>
+    Public Sub CheckPointKeepsItsFrictionAndBlocksAndDeletingOneRenumbersTheLaterOnes()
+        Handler = Function(f)
+                      If TypeOf f IsNot frm_Jyobu_mu Then Return False
+                      DirectCast(f, frm_Jyobu_mu).cmd_mu.Text = "0.6"
+                      DirectCast(f, frm_Jyobu_mu).Btn_OK.PerformClick()
+                      Return True
+                  End Function
+        Try
+            OnUi(Sub()
+                     NewDesignOnThePage()
+                     Page().Btn0207_AddKnt.PerformClick()
+                     Click(0, 3)
+                     Page().Btn0210_PairBlock.PerformClick()
+                     Click(0, 3)
+                     Click(5, 2)
+                     Click(0, 0, MouseButtons.Right)
+                     With WTN.jkd
+                         Assert.Equal({1, 2}, .no.Take(.count))
+                         Assert.Equal({0.6, 0}, { .mu(1), .kno(1)})
+                         Assert.Equal({1, 0}, { .bcount(1), .bno(1, 0)})
+                     End With
+                     Assert.True(Main().Enabled)
+
+                     Page().Btn0208_DelKnt.PerformClick()
+                     Click(0, 1)
+                     Click(0, 1)
+                     Assert.Equal({-999, 1}, WTN.jkd.no.Take(WTN.jkd.count))
+                 End Sub)
+        Finally
+            Handler = Nothing
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A layer top of 2.005 is no whole number of the 0.01 steps that trace the layer's edge;
+    ''' each case of the schematic is drawn, each within the time limit.
+    ''' </summary>
+    <Fact>
+    Public Sub SchematicDrawsEachCaseWithALayerTopOffTheTraceSteps()
+        Dim cases As New List(Of String)
+        Dim drawing = Task.Run(Sub()
+                                   OnUi(Sub()
+                                            Main().MenuItem_New.PerformClick()
+                                            Main().Tool_Bt07.Checked = True
+                                            Global.SOLLAZA.My.MyProject.Forms.FrmM_DosJkn.GridofSdos(0, 0).Value = "2.005"
+                                            Main().Tool_Bt10.Checked = True
+                                            cases.Add(JYO_JSN_SW)
+                                            Global.SOLLAZA.My.MyProject.Forms.FrmM_MskDat.Btn0903_Jyosai.PerformClick()
+                                            cases.Add(JYO_JSN_SW)
+                                        End Sub)
+                               End Sub)
+        Assert.True(drawing.Wait(60000), "the schematic did not finish drawing")
+        drawing.Wait()
+        Assert.Equal(2.005, OnUi(Function() WTN.sds.lv(0)))
+        Assert.Equal({"0", "1"}, cases)
+    End Sub
+
+    Private Shared Function Pixels(img As Image) As Color()
+        Dim bm = DirectCast(img, Bitmap)
+        Return (From y In Enumerable.Range(0, bm.Height \ 3) From x In Enumerable.Range(0, bm.Width \ 3) Select bm.GetPixel(x * 3, y * 3)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ArbitraryPressureDiagramFollowsEachEditOfItsBands()
+        OnUi(Sub()
+                 Main().MenuItem_New.PerformClick()
+                 Main().Tool_Bt11.Checked = True
+                 ' The first page: sheet pile, active side, persistent case.
+                 Dim tabs = Global.SOLLAZA.My.MyProject.Forms.FrmM_NinDos.Tab_C011
+                 Dim g = DirectCast(tabs.Controls.Find("GridofDList", True)(0), DataGridView)
+                 Dim pic = DirectCast(tabs.Controls.Find("Pic_gm0500", True)(0), PictureBox)
+                 DirectCast(tabs.Controls.Find("Opt_gm051", True)(0), RadioButton).Checked = True
+                 DirectCast(tabs.Controls.Find("Btn_gm0400", True)(0), Button).PerformClick()
+                 Assert.Equal({"1.00", "-7.50", "-7.50", "-15.00"}, {g(0, 0).Value, g(1, 0).Value, g(0, 1).Value, g(1, 1).Value})
+                 Dim before = Pixels(pic.Image)
+
+                 For Each c In {2, 3}
+                     g.CurrentCell = g(c, 0)
+                     g.BeginEdit(True)
+                     g.EditingControl.Text = CStr(10 * c)
+                     g.EndEdit()
+                 Next
+                 Assert.Equal("30.000", g(3, 0).Value)
+                 Assert.NotEqual(before, Pixels(pic.Image))
+
+                 g(3, 0).Value = ""
+                 Assert.Equal(before, Pixels(pic.Image))
+             End Sub)
+    End Sub
+End Class
