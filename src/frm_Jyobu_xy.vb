@@ -210,7 +210,7 @@ Public Class frm_Jyobu_xy
         n = Djzd.count
         ' Example: old points A=1, B=2, C=3 and new rows A, X, C, Y first get 1, 4, 3, 4. The
         ' later duplicate 4 then takes the highest unused number, 2, giving 1, 4, 3, 2.
-        For i = 1 To Djzd.count
+        For i = 0 To Djzd.count - 1
             mc(Djzd.no(i)) = 1
             If n < Djzd.no(i) Then
                 n = Djzd.no(i)

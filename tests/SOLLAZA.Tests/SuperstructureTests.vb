@@ -23,27 +23,86 @@ Public Class SuperstructureTests
     End Sub
 
     <Fact>
-    Public Sub LineAddedByMouseTakesTheLowestFreeNumberAndDeletingOneMarksItAndItsBlock()
-        OnUi(Sub()
-                 NewDesignOnThePage()
-                 Page().Btn0202_DelLine.PerformClick()
-                 Click(5, 3)
-                 Click(5, 3, MouseButtons.Right)
-                 With WTN
-                     Assert.Equal({-999, 2, 3, 4}, .jld.no.Take(.jld.count))
-                     Assert.Equal(-999, .jbd.no(0))
-                 End With
+    Public Sub LinesAddedByMouseTakeTheLowestFreeNumberAndDeletingOneMarksItAndItsBlock()
+        Handler = Function(f)
+                      If TypeOf f IsNot frm_Jyobu_xy Then Return False
+                      Dim g = DirectCast(f, frm_Jyobu_xy).GridofXY
+                      g(0, 4).Value = "0" : g(1, 4).Value = "5"
+                      g(0, 5).Value = "10" : g(1, 5).Value = "5"
+                      DirectCast(f, frm_Jyobu_xy).Btn_OK.PerformClick()
+                      Return True
+                  End Function
+        Try
+            OnUi(Sub()
+                     NewDesignOnThePage()
+                     ' A dialog left open by an earlier test would not read the design again.
+                     Global.SOLLAZA.My.MyProject.Forms.frm_Jyobu_xy = Nothing
+                     Page().Btn0200_Zahyo.PerformClick()
+                     ' Both new rows first take the count, 6; the later one then takes the highest
+                     ' free number.
+                     Assert.Equal({6, 5}, WTN.jzd.no.Skip(4).Take(WTN.jzd.count - 4))
+                     Assert.True(Main().Enabled)
 
-                 Page().Btn0201_AddLine.PerformClick()
-                 Click(10, 3)
-                 Click(0, 3)
-                 Click(0, 0, MouseButtons.Right)
-                 Click(0, 0, MouseButtons.Right)
-                 With WTN.jld
-                     Assert.Equal({1, 2, 3, 4}, .no.Take(.count))
-                     Assert.Equal({1, 0}, { .sno(0), .eno(0)})
-                 End With
-             End Sub)
+                     Page().Btn0201_AddLine.PerformClick()
+                     Click(0, 5)
+                     Click(10, 5)
+                     Click(0, 0, MouseButtons.Right)
+                     Click(0, 0, MouseButtons.Right)
+                     Page().Btn0202_DelLine.PerformClick()
+                     Click(5, 5)
+                     Click(5, 3)
+                     Click(5, 0, MouseButtons.Right)
+                     With WTN
+                         Assert.Equal({-999, 2, 3, 4, -999}, .jld.no.Take(.jld.count))
+                         Assert.Equal(-999, .jbd.no(0))
+                     End With
+
+                     Page().Btn0201_AddLine.PerformClick()
+                     Click(10, 5)
+                     Click(0, 5)
+                     With WTN.jld
+                         Assert.Equal({1, 2, 3, 4, -999}, .no.Take(.count))
+                         Assert.Equal({5, 4}, { .sno(0), .eno(0)})
+                     End With
+                 End Sub)
+        Finally
+            Handler = Nothing
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' With point 1 deleted the points are numbered 2, 3, 4; a point added then takes the free
+    ''' number 1, and the lines keep their ends.
+    ''' </summary>
+    <Fact>
+    Public Sub PointAddedAfterTheFirstIsDeletedTakesTheFreeNumber()
+        Handler = Function(f)
+                      If TypeOf f IsNot frm_Jyobu_xy Then Return False
+                      Dim g = DirectCast(f, frm_Jyobu_xy).GridofXY
+                      g.CurrentCell = g(0, 0)
+                      g.ContextMenuStrip.Items(3).PerformClick()
+                      For Each c In {0, 1}
+                          g.CurrentCell = g(c, 3)
+                          g.BeginEdit(True)
+                          g.EditingControl.Text = "5"
+                          g.EndEdit()
+                      Next
+                      DirectCast(f, frm_Jyobu_xy).Btn_OK.PerformClick()
+                      Return True
+                  End Function
+        Try
+            OnUi(Sub()
+                     NewDesignOnThePage()
+                     Global.SOLLAZA.My.MyProject.Forms.frm_Jyobu_xy = Nothing
+                     Page().Btn0200_Zahyo.PerformClick()
+                 End Sub)
+        Finally
+            Handler = Nothing
+        End Try
+        With WTN
+            Assert.Equal({2, 3, 4, 1}, .jzd.no.Take(.jzd.count))
+            Assert.Equal({2, 0, 1}, { .jld.no(1), .jld.sno(1), .jld.eno(1)})
+        End With
     End Sub
 
     <Fact>
@@ -84,6 +143,7 @@ Public Class SuperstructureTests
                      End With
                      Assert.True(Main().Enabled)
 
+                     ' Block A goes, and with it check point 1's link to it.
                      Page().Btn0204_DelBlock.PerformClick()
                      Click(5, 2)
                      Click(5, 2)
@@ -136,7 +196,7 @@ Public Class SuperstructureTests
     ''' </summary>
     <Fact>
     Public Sub SchematicDrawsEachCaseWithALayerTopOffTheTraceSteps()
-        Dim cases As New List(Of String)
+        Dim cases As New List(Of Integer)
         Dim drawing = Task.Run(Sub()
                                    OnUi(Sub()
                                             Main().MenuItem_New.PerformClick()
@@ -149,9 +209,8 @@ Public Class SuperstructureTests
                                         End Sub)
                                End Sub)
         Assert.True(drawing.Wait(60000), "the schematic did not finish drawing")
-        drawing.Wait()
         Assert.Equal(2.005, OnUi(Function() WTN.sds.lv(0)))
-        Assert.Equal({"0", "1"}, cases)
+        Assert.Equal({0, 1}, cases)
     End Sub
 
     Private Shared Function Pixels(img As Image) As Color()
