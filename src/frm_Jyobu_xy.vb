@@ -210,7 +210,7 @@ Public Class frm_Jyobu_xy
         n = Djzd.count
         ' Example: old points A=1, B=2, C=3 and new rows A, X, C, Y first get 1, 4, 3, 4. The
         ' later duplicate 4 then takes the highest unused number, 2, giving 1, 4, 3, 2.
-        For i = 1 To Djzd.count
+        For i = 0 To Djzd.count - 1
             mc(Djzd.no(i)) = 1
             If n < Djzd.no(i) Then
                 n = Djzd.no(i)
@@ -496,6 +496,7 @@ Public Class frm_Jyobu_xy
         Call Disp_Jyobu(FrmM_JbkDat.Pic_Jyobu, FrmM_JbkDat.Grp_Jyobu, WTN.jzd, WTN.jld, WTN.jbd, WTN.jkd, WTN.jk)
         FrmM_JbkDat.Pic_Jyobu.Refresh()
         Me.Enabled = False
+        Me.DialogResult = DialogResult.OK
         Me.Dispose()
     End Sub
 
@@ -509,6 +510,7 @@ Public Class frm_Jyobu_xy
         Call Disp_Jyobu(FrmM_JbkDat.Pic_Jyobu, FrmM_JbkDat.Grp_Jyobu, WTN.jzd, WTN.jld, WTN.jbd, WTN.jkd, WTN.jk)
         FrmM_JbkDat.Pic_Jyobu.Refresh()
         Me.Enabled = False
+        Me.DialogResult = DialogResult.Cancel
         Me.Dispose()
     End Sub
 
