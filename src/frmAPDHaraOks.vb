@@ -266,10 +266,12 @@ Public Class frmAPDHaraOks
             WTN.Hrs.dsw(WTN.Hrs.count) = WTN.HOS.dsw(i)
         Next
 
+        Me.DialogResult = DialogResult.OK
         Me.Dispose()
     End Sub
 
     Private Sub Btn_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Cancel.Click
+        Me.DialogResult = DialogResult.Cancel
         Me.Dispose()
 
     End Sub

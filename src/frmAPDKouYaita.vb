@@ -328,12 +328,14 @@ Public Class frmAPDKouYaita
 
         Call Set_List_NiniYaita(frmM_YitSgn.lst_yit)
 
+        Me.DialogResult = DialogResult.OK
         Dispose()
 
     End Sub
 
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Cancel.Click
+        Me.DialogResult = DialogResult.Cancel
         Me.Dispose()
     End Sub
 

@@ -78,6 +78,7 @@ Public Class frmError
     End Sub
 
     Private Sub CB_Exit_Click(sender As Object, e As EventArgs) Handles CB_Exit.Click
+        Me.DialogResult = DialogResult.OK
         Me.Dispose()
     End Sub
 

@@ -294,6 +294,7 @@ Partial Public Class frmRslt
     End Sub
     '閉じる
     Private Sub Btn_gm_OK_Click(sender As System.Object, e As System.EventArgs) Handles Btn_gm_OK.Click
+        Me.DialogResult = DialogResult.OK
         MyBase.Dispose()
     End Sub
     '計算結果ケース選択
