@@ -41,10 +41,11 @@ Module Custom_DragEvent
                 '1ファイルのみ
                 '2018/07/24 ドロップ可能なファイル指定
                 If frmMain.File_Open_Check(strings(0)) = 0 Then
-                    ' The same checks run again at drop time. The file opens only if SaveCheck
-                    ' returns 0 after pending changes are handled.
+                    ' The same checks run again at drop time. As in File_Open, changes are asked
+                    ' about only while ORG.DAT exists outside evaluation mode; the file opens only
+                    ' if SaveCheck then returns 0.
                     frmMain.ChkWtnData() 'ver1.4.0
-                    If SaveCheck(frmMain.OpenFileDialog1.FileName, WTN_New_F) = 0 Then
+                    If Not (Dir$("ORG.DAT") <> "" And SP_MODE <> -1) OrElse SaveCheck(frmMain.OpenFileDialog1.FileName, WTN_New_F) = 0 Then
                         frmMain.File_Open_SetFMenu(strings(0)) '2019/03/04
                     End If
                 End If

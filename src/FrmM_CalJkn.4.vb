@@ -28,9 +28,9 @@ Partial Public Class FrmM_CalJkn
         'Uターン条件の使用可・不可
         Select Case j
             Case 5
-                Gpb_gm0308.Enabled = True
-            Case 6
                 Gpb_gm0308.Enabled = False
+            Case 6
+                Gpb_gm0308.Enabled = True
         End Select
         'エントリー条件の使用可・不可
         Select Case j

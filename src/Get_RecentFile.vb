@@ -18,13 +18,13 @@ Module Get_RecentFile
             RecentFile(i + 1).Visible = False
         Next
 
-        ' Setting row i fills RecentFile(i + 1) with its value from column 1; only items 1 to 4
-        ' are cleared first.
+        ' Each setting fills the item of its key's number (RecentFileN fills RecentFile(N)),
+        ' whatever order the registry gives them in; only items 1 to 4 are cleared first.
         r = UBound(sFiles)
 
         For i = 0 To r
-            RecentFile(i + 1).Text = sFiles(i, 1)
-            RecentFile(i + 1).Visible = True
+            RecentFile(Val(Mid(sFiles(i, 0), 11))).Text = sFiles(i, 1)
+            RecentFile(Val(Mid(sFiles(i, 0), 11))).Visible = True
         Next i
 
     End Sub

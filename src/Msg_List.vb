@@ -28,8 +28,8 @@ Module Msg_List
         ' stay Nothing.
         ReDim HlpNm(11, 3)
         ' Spaces become %20 so the path keeps working as a URL with a #page fragment.
-        HlpPathM = "file:\\\" & WTN_PATH & "\操作説明.pdf"
-        HlpPathN = "file:\\\" & WTN_PATH & "\商品概説.pdf"
+        HlpPathM = "file:///" & Replace(WTN_PATH, "\", "/").TrimStart("/"c) & "/操作説明.pdf"
+        HlpPathN = "file:///" & Replace(WTN_PATH, "\", "/").TrimStart("/"c) & "/商品概説.pdf"
 
         HlpPathM = HlpPathM.Replace(" ", "%20")
         HlpPathN = HlpPathN.Replace(" ", "%20")

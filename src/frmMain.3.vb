@@ -63,9 +63,12 @@ Partial Public Class frmMain
         prc = System.Diagnostics.Process.Start("VIEWAEC2007.EXE", cmdArg)
 
         ' プログラム終了まで待機
+        Enabled = False
         Do Until prc.HasExited
             System.Threading.Thread.Sleep(10)   'タスク交換許可
+            Application.DoEvents()
         Loop
+        Enabled = True
         prc.Close()
         prc.Dispose()
     End Sub

@@ -52,7 +52,12 @@ Partial Public Class frmMain
         '   自動更新処理
         '-------------------------------------------------------------
         Dim p As Process = Process.Start("AutoVerUp.exe")
-        p.WaitForExit()
+        Enabled = False
+        Do Until p.HasExited
+            System.Threading.Thread.Sleep(10)
+            Application.DoEvents()
+        Loop
+        Enabled = True
 
         ' Exit code 0 leaves the program running as it is.
         If (p.ExitCode = 0) Then

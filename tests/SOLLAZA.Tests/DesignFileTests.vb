@@ -6,8 +6,10 @@ Imports System.Runtime.CompilerServices
 ''' Design files: saving as .tnz, opening every kind, and the readers' version rules. The samples in
 ''' DesignFiles/ are small hand-made files in the readers' layout (one design: 工事名, two soil
 ''' layers, two piles, four superstructure points; sample.hos beside them holds two added wales).
+''' Every design opened or saved joins the recent-file list, which is put back after each test.
 ''' </summary>
 Public Class DesignFileTests
+    Inherits RecentFilesKept
 
     Private Shared Function Samples(<CallerFilePath> Optional here As String = "") As String
         Return Path.Combine(Path.GetDirectoryName(here), "DesignFiles")
@@ -186,17 +188,58 @@ Public Class DesignFileTests
         Assert.Contains(Seen, Function(s) s.Contains(d & "none.tnzを開けません"))
     End Sub
 
+    ''' <summary>In evaluation mode, where nothing can be saved, an edited design is not asked about.</summary>
     <Fact>
-    Public Sub DesignDroppedOnTheWindowOpens()
+    Public Sub DesignDroppedOnTheWindowOpensWithoutASaveQuestionInEvaluationMode()
         Dim d = Folder()
+        Dim files = Directory.GetFiles(d).Length
+        Dim shown = 0
         OnUi(Sub()
                  Main.MenuItem_New.PerformClick()
+                 Main.Tool_Bt00.Checked = True
+                 Main.Txt_gm0000.Text = "変更した業務名称"
+                 shown = Seen.Count
                  Dim target As Control = Main.Controls(0)
                  Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {d & "sample.tn4k"}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
                  GetType(Control).GetMethod("OnDragDrop", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {drop})
                  AssertSampleDesign()
                  Assert.EndsWith("sample", Main.Text)
              End Sub)
+        Assert.Equal(shown, Seen.Count)
+        Assert.Equal(files, Directory.GetFiles(d).Length)
+    End Sub
+
+    ''' <summary>
+    ''' ファイル's recent entries n = 1..4 show the keys RecentFileN: opening a listed design moves it
+    ''' to the top once, and a deleted design's own entry goes with the later ones moving up. The
+    ''' entries are enabled as Sp_Pro_Menu_Check enables them when a licence is found.
+    ''' </summary>
+    <Fact>
+    Public Sub RecentFileEntriesFollowTheirKeys()
+        Dim d = Folder()
+        For Each n In {"a", "b", "c", "d"}
+            File.Copy(d & "sample.tn4g", d & n & ".tn4g")
+            File.Copy(d & "sample.hos", d & n & ".hos")
+        Next
+        OnUi(Sub()
+                 Dim items = {Main.MenuItem_RecentFile01, Main.MenuItem_RecentFile02, Main.MenuItem_RecentFile03, Main.MenuItem_RecentFile04}
+                 Dim listed = Function() String.Join("|", items.Where(Function(m) m.Available).Select(Function(m) Path.GetFileNameWithoutExtension(m.Text)))
+                 For Each n In {"a", "b", "c", "d", "b"}
+                     Main.File_Open_SetFMenu(d & n & ".tn4g")
+                 Next
+                 Assert.Equal("b|d|c|a", listed())
+                 File.Delete(d & "d.tn4g")
+                 Array.ForEach(items, Sub(m) m.Enabled = True)
+                 Try
+                     items(1).PerformClick()
+                     Assert.Equal("b|c|a", listed())
+                     items(1).PerformClick()
+                     Assert.Equal("c|b|a", listed())
+                 Finally
+                     Array.ForEach(items, Sub(m) m.Enabled = False)
+                 End Try
+             End Sub)
+        Assert.Contains(Seen, Function(s) s.Contains(d & "d.tn4gを開けません"))
     End Sub
 
     <Fact>

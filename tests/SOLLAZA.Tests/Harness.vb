@@ -7,7 +7,9 @@ Imports System.Threading
 ''' Starts the program once, as its start runs it (Start.Main on one UI thread, in the program
 ''' folder), and runs test code on that thread, where the forms' default instances live. Modal
 ''' dialogs that open meanwhile are answered as a user would: by Handler when a test sets it,
-''' else with the next queued answer, else OK; each one's title and text is kept in Seen.
+''' else with the next queued answer, else OK; each one's title and text is kept in Seen. The start
+''' runs with 起動時に最新バージョンをチェック stored on: the updater stand-in it starts is ended as
+''' it shows, and the stored setting is put back once the main window is open.
 ''' </summary>
 Public Module Harness
     Public ReadOnly Seen As New List(Of String)
@@ -31,10 +33,25 @@ Public Module Harness
                                     Ready.Set()
                                 End Try
                             End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.IsBackground = True
-        t.Start()
-        If Not Ready.WaitOne(120000) Then Throw New TimeoutException("the main window did not open")
+        Dim kept = GetSetting("sollaza", "Settings", "VerCheckFlag", "")
+        SaveSetting("sollaza", "Settings", "VerCheckFlag", "True")
+        Try
+            t.SetApartmentState(ApartmentState.STA)
+            t.IsBackground = True
+            t.Start()
+            For i = 1 To 1200
+                If Ready.WaitOne(100) Then Exit Sub
+                For Each p In Process.GetProcesses()
+                    Try
+                        If IO.File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("AutoVerUp.exe") Then p.Kill()
+                    Catch ex As Exception
+                    End Try
+                Next
+            Next
+            Throw New TimeoutException("the main window did not open")
+        Finally
+            If kept = "" Then DeleteSetting("sollaza", "Settings", "VerCheckFlag") Else SaveSetting("sollaza", "Settings", "VerCheckFlag", kept)
+        End Try
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
@@ -68,3 +85,30 @@ Public Module Harness
         Return r
     End Function
 End Module
+
+''' <summary>
+''' Keeps the registry's recent-file list (GetSetting's "Recent Files") as a test class found it and
+''' puts it back after each test; a class whose tests open or save designs inherits it.
+''' </summary>
+Public Class RecentFilesKept
+    Implements IDisposable
+    Const Key As String = "Software\VB and VBA Program Settings\sollaza\Recent Files"
+    Private ReadOnly Kept As Dictionary(Of String, Object)
+
+    Public Sub New()
+        Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Key)
+            Kept = k.GetValueNames().ToDictionary(Function(n) n, Function(n) k.GetValue(n))
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Using k = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Key)
+            For Each n In k.GetValueNames()
+                k.DeleteValue(n)
+            Next
+            For Each v In Kept
+                k.SetValue(v.Key, v.Value)
+            Next
+        End Using
+    End Sub
+End Class

@@ -37,7 +37,10 @@ Public Class HelpTests
                  Global.SOLLAZA.My.MyProject.Forms.frmMain.Tool_Bt00.Checked = True
                  Global.SOLLAZA.My.MyProject.Forms.frmMain.Bt_Help000.PerformClick()
              End Sub)
-        Assert.EndsWith("操作説明.pdf#page=20", ViewerAddress(log))
+        Dim address = New Uri(ViewerAddress(log))
+        Assert.Equal({"file", "#page=20"}, {address.Scheme, address.Fragment})
+        Assert.Equal(OnUi(Function() IO.Path.Combine(WTN_PATH, "操作説明.pdf")), address.LocalPath)
+        Assert.True(IO.File.Exists(address.LocalPath))
     End Sub
 
     <Fact>

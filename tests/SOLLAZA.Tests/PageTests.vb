@@ -107,12 +107,25 @@ Public Class PageTests
         OnUi(Sub()
                  Open(1)
                  Dim f = Forms.FrmM_CalJkn
+                 ' 仮想海底面位置 (under 全面, whose group 差分 greys): 任意指定 opens its level boxes,
+                 ' つりあい位置 (worked out) greys them, on a click and when the page is filled again.
+                 f.Rbt_gm0100.Checked = True
+                 f.Rbt_gm0106.Checked = True
+                 Assert.True(f.Gpb_gm0308.Enabled)
+                 f.Rbt_gm0105.Checked = True
+                 Assert.False(f.Gpb_gm0308.Enabled)
+                 f.Rbt_gm0106.Checked = True
                  f.Rbt_gm0101.Checked = True
                  f.Txt_gm0105.Text = "3.5"
                  f.Txt_gm0133.Text = "25"
-                 AwayAndBack(1, Sub() Assert.Equal({2.0, 3.5, 25.0}, {WTN.cl.yt.calsw, WTN.cl.yt.dlen, WTN.ad.Nqu}))
+                 AwayAndBack(1, Sub()
+                                    Assert.Equal({2.0, 3.5, 25.0}, {WTN.cl.yt.calsw, WTN.cl.yt.dlen, WTN.ad.Nqu})
+                                    f.Rbt_gm0105.Checked = True ' the design's 任意指定 is set again on return
+                                End Sub)
                  Assert.True(f.Rbt_gm0101.Checked)
                  Assert.Equal({"3.50", "25.0"}, {f.Txt_gm0105.Text, f.Txt_gm0133.Text})
+                 f.Rbt_gm0100.Checked = True
+                 Assert.True(f.Gpb_gm0308.Enabled)
              End Sub)
     End Sub
 

@@ -9,6 +9,8 @@ Public Class StartTests
                  Assert.False(f.MenuItem_Save.Enabled)
                  Assert.False(f.MenuItem_SaveAs.Enabled)
                  Assert.False(f.ToolStripButton4.Enabled)
+                 ' The harness starts with 起動時に最新バージョンをチェック stored on: read back at the start.
+                 Assert.True(f.MenuItem_NewVer.Checked)
              End Sub)
         Assert.Contains(Seen, Function(s) s.StartsWith("評価版"))
     End Sub
