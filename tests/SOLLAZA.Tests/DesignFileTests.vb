@@ -235,11 +235,18 @@ Public Class DesignFileTests
                      Assert.Equal("b|c|a", listed())
                      items(1).PerformClick()
                      Assert.Equal("c|b|a", listed())
+                     For Each n In {"c", "b", "a"}
+                         File.Delete(d & n & ".tn4g")
+                         items(0).PerformClick()
+                     Next
+                     Assert.Equal("", listed())
                  Finally
                      Array.ForEach(items, Sub(m) m.Enabled = False)
                  End Try
              End Sub)
-        Assert.Contains(Seen, Function(s) s.Contains(d & "d.tn4gを開けません"))
+        For Each n In {"d", "c", "b", "a"}
+            Assert.Contains(Seen, Function(s) s.Contains(d & n & ".tn4gを開けません"))
+        Next
     End Sub
 
     <Fact>
