@@ -33,8 +33,10 @@ Module Chk_Sort_XYNO
                 xy = 0
                 ' The last entry is left out of the angle test.
                 dd_int = jbd.xycount(k) - 1
-                For i = 0 To dd_int - 1
-                    For j = 0 To dd_int - 1
+                i = 0
+                Do While i < dd_int - xy
+                    j = i + 1
+                    Do While j < dd_int - xy
                         If i <> j Then
                             If (Math.Abs(dz(i) - dz(j)) < 0.0001) And (Math.Abs(dy(i) - dy(j)) < 0.0001) Then '20190325
                                 ' A point within 0.0001 of another is removed by shifting later
@@ -44,10 +46,13 @@ Module Chk_Sort_XYNO
                                     dy(ii) = dy(ii + 1)
                                 Next ii
                                 xy = xy + 1
+                                j = j - 1
                             End If
                         End If
-                    Next j
-                Next i
+                        j = j + 1
+                    Loop
+                    i = i + 1
+                Loop
                 dd_int = dd_int - xy
                 For i = 0 To dd_int - 1
                     j = i - 1
