@@ -1042,6 +1042,10 @@ Module Draw_Gmn
             Pic_bm.DrawString("下限値に上限値の値を採用します", jfont, Brushes.White, sx, sy)
         End If
 
+        'リソースを解放する
+        jfont.Dispose()
+        jfont2.Dispose()
+
         '再描画
         Pic_gm.Invalidate()
     End Sub
