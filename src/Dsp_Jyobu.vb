@@ -221,6 +221,10 @@ Module Dsp_Jyobu
             End If
         End If
 
+        My_Pen.Dispose()
+        Kj_Pen.Dispose()
+        MyFont.Dispose()
+
     End Sub
 
 End Module
