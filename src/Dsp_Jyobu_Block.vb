@@ -53,13 +53,16 @@ Module Dsp_Jyobu_Block
             End If
         Next i
 
+        Pbrush.Dispose()
+        Pbrush_txt.Dispose()
+
     End Sub
 
     Public Sub Disp_Blk_Fill(ByVal Grphc As Graphics, ByVal no As Integer, ByVal blk As Jyobu_Block_Data, ByVal xy As Jyobu_Zahyo_Data, ByVal BrushColor As Drawing.Brush)
 
         Dim i As Integer
 
-        Dim win(blk.xycount(no)) As Point
+        Dim win(blk.xycount(no) - 1) As Point
         For i = 0 To CInt(blk.xycount(no) - 1)
             ' xyno(no, i) is the index in xy of the block's i-th vertex.
             win(i).X = pd.Gx + (xy.xx(blk.xyno(no, i)) - pd.kx) * pd.scl
@@ -91,6 +94,7 @@ Module Dsp_Jyobu_Block
         ' Shifted left by half of Char_lengthP(msg, 18) and up 9 px so the label centres on the
         ' point.
         Grp_Jyobu.DrawString(msg, jFont, BrushColor, CSng((px - Char_lengthP(msg, 18) * 0.5)), CSng(py - 9))
+        jFont.Dispose()
     End Sub
 
     ''' <summary>
@@ -109,7 +113,7 @@ Module Dsp_Jyobu_Block
                         knt.bno(n, no) = -999
                     End If
                 Next no
-                For no = 0 To knt.bcount(n) - 1
+                For no = knt.bcount(n) - 1 To 0 Step -1
                     If knt.bno(n, no) = -999 Then
                         For i = no To knt.bcount(n) - 2
                             knt.bno(n, i) = knt.bno(n, i + 1)
