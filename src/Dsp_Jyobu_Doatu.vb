@@ -13,10 +13,10 @@ Module Dsp_Jyobu_Doatu
             End If
         Next
 
-        ' There is no Preserve, so growing the array resets every row, not only row no. Fifty
+        ' Preserve keeps the entries of every row when the array grows. Fifty
         ' spare columns are added.
         If n > UBound(WTN.jkd.dno, 2) Then
-            ReDim WTN.jkd.dno(UBound(WTN.jkd.dno, 1), n + 50)
+            ReDim Preserve WTN.jkd.dno(UBound(WTN.jkd.dno, 1), n + 50)
         End If
 
         WTN.jkd.dcount(no) = 0
