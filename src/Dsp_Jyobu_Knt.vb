@@ -8,9 +8,9 @@ Module Dsp_Jyobu_Knt
         gx = pd.Gx + (xy.xx(knt.kno(no)) - pd.kx) * pd.scl
         gy = pd.Gy - (xy.yy(knt.kno(no)) - pd.ky) * pd.scl
         Call Disp_Knt_No(Grp_Jyobu, no, gx, gy, knt, BrushColor)
-        ' The 8x8 circle's top-left corner is at (gx-5, gy-5), so its centre sits 1 px up and left
-        ' of the node.
-        Grp_Jyobu.DrawEllipse(MyPen, gx - 5, gy - 5, 8, 8)
+        ' The 8x8 circle's top-left corner is at (gx-4, gy-4), so its centre sits on
+        ' the node.
+        Grp_Jyobu.DrawEllipse(MyPen, gx - 4, gy - 4, 8, 8)
     End Sub
 
     '描画（鉛直支点の番号）
@@ -20,6 +20,7 @@ Module Dsp_Jyobu_Knt
         ' Str puts a leading space before non-negative numbers, for example " 3".
         mystr = Str(knt.no(no))
         Grp_Jyobu.DrawString(mystr, MyFont, BrushColor, px, py - 9)
+        MyFont.Dispose()
     End Sub
 
     '描画(土圧計算開始終了点  ）
@@ -37,6 +38,7 @@ Module Dsp_Jyobu_Knt
 
         mystr = Str(no)
         Grp_Jyobu.DrawString(mystr, MyFont, BrushColor, gx, gy - 9)
+        MyFont.Dispose()
     End Sub
 
 End Module
