@@ -25,5 +25,6 @@ Module Dsp_Jyobu_Xy
                 no2 = no2 + 1
             End If
         Next
+        MyFont.Dispose()
     End Sub
 End Module
