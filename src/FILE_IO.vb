@@ -48,8 +48,8 @@ Module FILE_IO
                 Using sr2 As New System.IO.StreamReader(chk_fname, _
                 System.Text.Encoding.GetEncoding("Shift-JIS"))
                     rt = False
-                    ' Only the first file drives the loop, so lines left over in the check file
-                    ' are never compared. Past the end of the check file ReadLine gives Nothing,
+                    ' Only the first file drives the loop; lines left over in the check file once
+                    ' it ends count as a change. Past the end of the check file ReadLine gives Nothing,
                     ' which compares as an empty line.
                     Do While sr.Peek() <> -1
                         'ＯＲＧデータ読み込み
@@ -86,6 +86,9 @@ Module FILE_IO
                             End If
                         End If
                     Loop
+                    If Not rt AndAlso sr.Peek() = -1 AndAlso sr2.Peek() <> -1 Then
+                        rt = True
+                    End If
                 End Using
             End Using
         Catch ex As Exception
