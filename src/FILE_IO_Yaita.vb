@@ -258,6 +258,7 @@ Module FILE_IO_Yaita
                 SW.Close()
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
