@@ -26,14 +26,14 @@ Partial Module FILE_IO_tn5
 
     End Function
     Public Sub Open_BKS_File(FileName As String)
-        ' All exceptions are swallowed, so the caller cannot tell a failed load from a good one,
-        ' and a partly filled WTN.BKS remains.
+        ' Exceptions are passed on to the caller, and a partly filled WTN.BKS remains.
         Try
             Using sr As New System.IO.StreamReader(FileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 Open_BKS_Data(sr, WTN.BKS)
             End Using
 
         Catch ee As Exception
+            Throw
         End Try
 
 
