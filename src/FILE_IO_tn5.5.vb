@@ -27,8 +27,8 @@ Partial Module FILE_IO_tn5
     End Function
 
     ''' <summary>
-    ''' Any exception from opening the file or from Save_BKS_Data stops here without a result, so
-    ''' the caller cannot tell whether the file was written.
+    ''' Any exception from opening the file or from Save_BKS_Data is passed on to the caller, so
+    ''' the caller can tell whether the file was written.
     ''' </summary>
     Public Sub Save_BKS_File(ByVal fname As String)
         Try
@@ -36,6 +36,7 @@ Partial Module FILE_IO_tn5
                 Save_BKS_Data(swt, WTN.BKS)
             End Using
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
@@ -379,7 +380,7 @@ Partial Module FILE_IO_tn5
 
 
         Catch ex As Exception
-            ' Errors go back to the caller. Save_BKS_File drops them.
+            ' Errors go back to the caller. Save_BKS_File passes them on.
             Throw ex
         End Try
 
