@@ -18,8 +18,8 @@ Module FILE_O_Calinfo
         '保存先のファイルパス
         Dim WTNFilePath As String = WTN_PATH & "\" & FileName
         Try
-            ' This overwrites any existing file. Failures are swallowed, so the caller cannot tell
-            ' whether the file was written, and a partly written file may remain.
+            ' This overwrites any existing file. Failures are raised to the caller, and a partly
+            ' written file may remain.
             Using msg As New System.IO.StreamWriter(WTNFilePath, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 wrioch = Pfname
                 msg.WriteLine(wrioch)
@@ -48,6 +48,7 @@ Module FILE_O_Calinfo
                 msg.WriteLine(wrioch)
             End Using
         Catch ex As Exception
+            Throw
 
         End Try
 
@@ -78,6 +79,7 @@ Module FILE_O_Calinfo
 
             End Using
         Catch ex As Exception
+            Throw
 
         End Try
 
