@@ -26,6 +26,7 @@ Module FILE_O_KYit
                 wf.WriteLine(wrioch)
             End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
