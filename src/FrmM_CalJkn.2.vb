@@ -202,11 +202,11 @@ Partial Public Class FrmM_CalJkn
                 Gpb_gm0109.Text = "L1地震動"
 
             Case Else
-                ' Standard 1 enables Rbt_gm0102 but leaves Lbl_gm0302_KsoIchi and Txt_gm0102 as
-                ' they were, so after switching from standard 3 they stay disabled until another
-                ' branch sets them.
+                ' Standard 1 enables Rbt_gm0102, Lbl_gm0302_KsoIchi and Txt_gm0102.
                 If jk.skijun = 1 Then
                     Rbt_gm0102.Enabled = True
+                    Lbl_gm0302_KsoIchi.Enabled = True
+                    Txt_gm0102.Enabled = True
                 Else
                     Rbt_gm0102.Enabled = False
                     ' For standards other than 1 and 3, the Txt_gm0102 input and its label are

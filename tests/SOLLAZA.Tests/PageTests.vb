@@ -126,6 +126,14 @@ Public Class PageTests
                  Assert.Equal({"3.50", "25.0"}, {f.Txt_gm0105.Text, f.Txt_gm0133.Text})
                  f.Rbt_gm0100.Checked = True
                  Assert.True(f.Gpb_gm0308.Enabled)
+
+                 ' 津波引波時, greyed under 港湾基準(H30), opens again under 港湾基準(H11).
+                 For Each standard In {Main.Rbt_gm0000, Main.Rbt_gm0001}
+                     Main.Tool_Bt00.Checked = True
+                     standard.Checked = True
+                     Main.Tool_Bt01.Checked = True
+                     Assert.Equal(standard Is Main.Rbt_gm0001, f.Txt_gm0102.Enabled)
+                 Next
              End Sub)
     End Sub
 
