@@ -1212,6 +1212,7 @@ Partial Public Class FrmM_DosJkn
                 Pnl_gm0700.Visible = False
                 Pnl_gm0701.Visible = False
                 GridofSdos.Columns(12).Visible = True
+                GridofSdos.Width = 918 + GridofSdos.Columns(12).Width
             End If
 
         End If
