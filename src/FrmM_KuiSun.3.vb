@@ -589,6 +589,8 @@ Partial Public Class FrmM_KuiSun
         End If
         If sw_Hon_Kui = 0 Then
             Grid.Columns(15).Visible = False
+        Else
+            Grid.Columns(15).Visible = True
         End If
         'ヘッダ高さ決定
         Grid.ColumnHeadersHeight = 51
