@@ -383,7 +383,7 @@ Public Class FrmM_NinDos_Dat
                 Select Case P_Index
                     Case 0
                         For i = 0 To WTN.sds.count - 1
-                            If WTN.jk.tn_tnb >= WTN.sds.lv(i) Then
+                            If WTN.jk.ti_tnb >= WTN.sds.lv(i) Then
                                 If Math.Abs(WTN.jk.ti_tnb - WTN.sds.lv(i)) < 0.001 Then
                                     ci = i
                                     Exit For
@@ -435,6 +435,12 @@ Public Class FrmM_NinDos_Dat
                         Next
                 End Select
         End Select
+        If j > 0 Then
+            For i = j To GridofDList.Rows.Count - 1
+                GridofDList.Rows(i).Cells(0).Value = ""
+                GridofDList.Rows(i).Cells(1).Value = ""
+            Next
+        End If
 
     End Sub
 End Class

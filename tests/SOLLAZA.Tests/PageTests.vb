@@ -328,8 +328,14 @@ Public Class PageTests
                  Assert.True(opt.Checked And grid.Enabled)
                  Assert.Equal("3.00|-2.00|10.000|12.000", Shown(grid, 0, 4))
                  Assert.Equal("-2.00|-9.00|12.000|20.000", Shown(grid, 1, 4))
+                 ' The layer button lists the template's three layers; a row typed below them is
+                 ' emptied, so that it is not read as a fourth.
+                 TypeIn(grid, Nothing, Nothing, Nothing, {"-30", "-40", "1", "2"})
+                 DirectCast(page.Controls.Find("Btn_gm0400", True)(0), Button).PerformClick()
+                 Assert.Equal("1.00|-7.50", Shown(grid, 0, 2))
+                 Assert.Equal("|", Shown(grid, 3, 2))
                  ' 新規 keeps 任意土圧 (the template holds none): it is emptied again for the other tests.
-                 TypeIn(grid, {"", "", "", ""}, {"", "", "", ""})
+                 TypeIn(grid, {"", "", "", ""}, {"", "", "", ""}, {"", "", "", ""}, {"", "", "", ""})
                  DirectCast(page.Controls.Find("Opt_gm050", True)(0), RadioButton).Checked = True
                  Main.Tool_Bt00.Checked = True
              End Sub)
