@@ -505,7 +505,7 @@ Partial Class FrmM_YitSgn
         Me.Gpb_gm0316.Controls.Add(Me.Gpb_gm0317)
         Me.Gpb_gm0316.Location = New System.Drawing.Point(446, 44)
         Me.Gpb_gm0316.Name = "Gpb_gm0316"
-        Me.Gpb_gm0316.Size = New System.Drawing.Size(421, 129)
+        Me.Gpb_gm0316.Size = New System.Drawing.Size(421, 152)
         Me.Gpb_gm0316.TabIndex = 2
         Me.Gpb_gm0316.TabStop = False
         Me.Gpb_gm0316.Text = "矢板の材質"
@@ -519,7 +519,7 @@ Partial Class FrmM_YitSgn
         Me.Gpb_gm0319.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Gpb_gm0319.Location = New System.Drawing.Point(281, 25)
         Me.Gpb_gm0319.Name = "Gpb_gm0319"
-        Me.Gpb_gm0319.Size = New System.Drawing.Size(133, 71)
+        Me.Gpb_gm0319.Size = New System.Drawing.Size(133, 118)
         Me.Gpb_gm0319.TabIndex = 2
         Me.Gpb_gm0319.TabStop = False
         Me.Gpb_gm0319.Text = "鋼管矢板"
