@@ -24,7 +24,7 @@ Module Set_Jyobu_kentBlk
         Next i
         ' Grows the columns to the selected count plus 50 spare.
         If j > UBound(jkd.bno, 2) Then
-            ReDim jkd.bno(UBound(jkd.bno, 1), j + 50)
+            ReDim Preserve jkd.bno(UBound(jkd.bno, 1), j + 50)
         End If
         jkd.bcount(no) = 0
         For i = 0 To count - 1
