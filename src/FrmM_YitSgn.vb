@@ -239,10 +239,9 @@ Public Class FrmM_YitSgn
         ' checked are dropped.
         ny.kycc = 0
         ny.aycc = 0
-        ' Item ii of lst_yit is read as entry ii of Nya. The list must therefore have at least
-        ' Nya.count items, in the same order.
+        ' Entries numbered 0 or less have no row in lst_yit; ListPos gives each other entry's row.
         For ii = 0 To Nya.count - 1
-            If lst_yit.GetItemChecked(ii) = True Then
+            If Nya.no(ii) > 0 AndAlso lst_yit.GetItemChecked(ListPos(Nya, ii)) = True Then
                 If Nya.dsw(ii) = 0 Then
                     ny.kyno(ny.kycc) = Nya.no(ii)
                     ny.kycc = ny.kycc + 1

@@ -85,8 +85,8 @@ Module Set_List_Yit
                 ' Numbers in kyno only tick rows whose dsw is 0.
                 If Nya.dsw(j) = 0 Then
                     '矢板番号が一致したらチェック入
-                    If ny.kyno(i) = Nya.no(j) Then
-                        lst.SetItemChecked(j, True)
+                    If ny.kyno(i) = Nya.no(j) AndAlso Nya.no(j) > 0 Then
+                        lst.SetItemChecked(ListPos(Nya, j), True)
                         ' Only the first row with a matching number is ticked.
                         Exit For
                     End If
@@ -100,13 +100,22 @@ Module Set_List_Yit
                 ' Numbers in ayno only tick rows whose dsw is 1.
                 If Nya.dsw(j) = 1 Then
                     '矢板番号が一致したらチェック入
-                    If ny.ayno(i) = Nya.no(j) Then
-                        lst.SetItemChecked(j, True)
+                    If ny.ayno(i) = Nya.no(j) AndAlso Nya.no(j) > 0 Then
+                        lst.SetItemChecked(ListPos(Nya, j), True)
                         Exit For
                     End If
                 End If
             Next j
         Next i
     End Sub
+
+    Public Function ListPos(ByRef Nya As include.Yaita_Data, ByVal j As Integer) As Integer
+        Dim k As Integer
+        Dim pos As Integer = 0
+        For k = 0 To j - 1
+            If Nya.no(k) > 0 Then pos += 1
+        Next k
+        Return pos
+    End Function
 
 End Module

@@ -448,12 +448,12 @@ Partial Public Class frmMain
         Dim i As Integer
         With WTN
             ' The counters restart at zero, so each open rebuilds the two lists instead of
-            ' appending. Checked entries with dsw 0 go to kyno and all others to ayno. lst_yit
-            ' must hold at least Nya.count items, in the same order as Nya.
+            ' appending. Checked entries with dsw 0 go to kyno and all others to ayno. Entries
+            ' numbered 0 or less have no row in lst_yit; ListPos gives each other entry's row.
             .ny.kycc = 0
             .ny.aycc = 0
             For i = 0 To .Nya.count - 1
-                If FrmM_YitSgn.lst_yit.GetItemChecked(i) Then
+                If .Nya.no(i) > 0 AndAlso FrmM_YitSgn.lst_yit.GetItemChecked(ListPos(.Nya, i)) Then
                     If .Nya.dsw(i) = 0 Then
                         .ny.kyno(.ny.kycc) = .Nya.no(i)
                         .ny.kycc = .ny.kycc + 1
