@@ -66,15 +66,18 @@ Public Class frmError
         End If
         Me.Width = Lbl_gm.Width + 100
         Me.Height = Lbl_gm.Height + 100
-        ' CB_Help.Visible must be set before Load.
+        CB_Exit.Top = Lbl_gm.Height + 20
+        CB_Help.Left = (Me.Width / 2) + 2
+        CB_Help.Top = Lbl_gm.Height + 20
+    End Sub
+
+    Private Sub frmError_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        ' CB_Help.Visible must be set before the form is shown.
         If CB_Help.Visible = True Then
             CB_Exit.Left = (Me.Width / 2) - CB_Exit.Width - 2
         Else
             CB_Exit.Left = (Me.Width / 2) - (CB_Exit.Width / 2)
         End If
-        CB_Exit.Top = Lbl_gm.Height + 20
-        CB_Help.Left = (Me.Width / 2) + 2
-        CB_Help.Top = Lbl_gm.Height + 20
     End Sub
 
     Private Sub CB_Exit_Click(sender As Object, e As EventArgs) Handles CB_Exit.Click
