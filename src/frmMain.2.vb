@@ -394,6 +394,9 @@ Event_End:
             End If
 
         Catch ex As Exception
+            MsgBox("ファイルを開けませんでした。" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, frmMainName & StrOpenFileName)
+            WTN_DFILE = "無題"
+            Me.Text = frmMainName & "無題"          'タイトルバー
             rtn = -1
             GoTo Event_End
         End Try

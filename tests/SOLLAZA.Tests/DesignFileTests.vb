@@ -103,7 +103,14 @@ Public Class DesignFileTests
                  AssertSampleDesign()
                  Assert.Contains("追加矢板１", WTN.Nya.nm.Take(WTN.Nya.count))
                  Assert.EndsWith("plan", Main.Text)
+
+                 ' Without its .hos the open stops part way; the design is untitled, so that no
+                 ' save goes to the file's name.
+                 File.Delete(d & "plan.hos")
+                 Assert.Equal(-1, Main.File_Open_SetFMenu(d & "plan.tn5"))
+                 Assert.EndsWith("無題", Main.Text)
              End Sub)
+        Assert.Contains(Seen, Function(s) s.Contains(d & "plan.tn5") AndAlso s.Contains("ファイルを開けませんでした。"))
     End Sub
 
     <Theory>
