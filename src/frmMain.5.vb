@@ -648,8 +648,8 @@ Partial Public Class frmMain
             ' status bar. For example, a client height of 681 with strips of 24, 25, 25 and 22
             ' leaves 585.
             ph = Me.ClientSize.Height - MenuStrip1.Height - ToolStrip1.Height - ToolStrip2.Height - StatusStrip1.Height
-            ' Only Tab_gm(0) to Tab_gm(10) are resized, so Tab_gm must hold at least 11 entries.
-            For i = 0 To 10
+            ' Every entry of Tab_gm is resized, so each tab fills the new client area.
+            For i = 0 To Tab_gm.Length - 1
                 Tab_gm(i).Width = pw
                 Tab_gm(i).Height = ph
             Next
