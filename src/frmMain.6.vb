@@ -66,7 +66,7 @@ Partial Public Class frmMain
         ' Exit code 3 sets AUTO_SW so FormClosing skips the save prompt, then End stops the
         ' process at once.
         If (p.ExitCode = 259) Then
-            Exit Sub
+            p.Close() : p.Dispose() : Exit Sub
         End If
         If (p.ExitCode = 3) Then
             p.Close() : p.Dispose() : AUTO_SW = True : Call Application.Exit() : End
@@ -334,7 +334,7 @@ Partial Public Class frmMain
                     ans = 1
                 End If
             Else
-                ans = 1
+                Exit Sub
             End If
         Loop
 
