@@ -158,8 +158,16 @@ Public Class SuperstructureTests
 
     <Fact>
     Public Sub CheckPointKeepsItsFrictionAndBlocksAndDeletingOneRenumbersTheLaterOnes()
+        Dim refused As Boolean
         Handler = Function(f)
                       If TypeOf f IsNot frm_Jyobu_mu Then Return False
+                      ' Text that is no number leaves the dialog open for another entry.
+                      DirectCast(f, frm_Jyobu_mu).cmd_mu.Text = "abc"
+                      Try
+                          DirectCast(f, frm_Jyobu_mu).Btn_OK.PerformClick()
+                          refused = Not f.IsDisposed
+                      Catch ex As InvalidCastException
+                      End Try
                       DirectCast(f, frm_Jyobu_mu).cmd_mu.Text = "0.6"
                       DirectCast(f, frm_Jyobu_mu).Btn_OK.PerformClick()
                       Return True
@@ -188,6 +196,7 @@ Public Class SuperstructureTests
         Finally
             Handler = Nothing
         End Try
+        Assert.True(refused)
     End Sub
 
     ''' <summary>
