@@ -709,8 +709,8 @@ Module include
                 If Not IsNothing(Sdt.Samples(i).UnitWeight_Saturated) Then hgnm(i) = Val(Sdt.Samples(i).UnitWeight_Saturated)
                 If Not IsNothing(Sdt.Samples(i).UnitWeight_Wet) Then sgnm(i) = Val(Sdt.Samples(i).UnitWeight_Wet)
                 If Not IsNothing(Sdt.Samples(i).Kh_CalcMethod) Then
-                    ' The text must equal one of these labels exactly, apart from case. ksw takes
-                    ' 1 to 7 in the order listed.
+                    ' The text must equal one of these labels exactly, apart from case; label 6 is
+                    ' taken with either form of 値. ksw takes 1 to 7 in the order listed.
                     Select Case Sdt.Samples(i).Kh_CalcMethod
                         Case "Kh値直接入力"
                             ksw(i) = 1
@@ -722,7 +722,7 @@ Module include
                             ksw(i) = 4
                         Case "E0値→Kh値（道路橋示方書）"
                             ksw(i) = 5
-                        Case "粘性土qu→N値→Kh值"
+                        Case "粘性土qu→N値→Kh値", "粘性土qu→N値→Kh值"
                             ksw(i) = 6
                         Case "相関式 Kh = 3910N^0.733"
                             ksw(i) = 7
@@ -787,6 +787,7 @@ Module include
 
         Public Sub Copy(ByVal mND As NinniDatsu_Data)
             Init(mND.count)
+            count = mND.count
             For i As Integer = 0 To count - 1
                 lvu = mND.lvu.Clone
                 lvd = mND.lvd.Clone
