@@ -1488,7 +1488,7 @@ non1:
                     For jj = 0 To count - 1
                         If j <> jj Then
                             For ii = 0 To tds(jj).count - 1
-                                If i <> ii Then
+                                If tds(jj).BrushNum(ii) = -1 Then
                                     If tds(j).mdsFlag(i) = tds(jj).mdsFlag(ii) And
                                         tds(j).sgnm(i) = tds(jj).sgnm(ii) And
                                         tds(j).hgnm(i) = tds(jj).hgnm(ii) And

@@ -41,7 +41,7 @@ Module FILE_IO
         '   エラーチェック
         Try
             ' Both names are relative, so they resolve against the current directory. If either
-            ' file cannot be opened, the result stays False and the data counts as unchanged.
+            ' file cannot be read, the result is True and the data counts as changed.
             Using sr As New System.IO.StreamReader(fname, _
                 System.Text.Encoding.GetEncoding("Shift-JIS"))
                 ' オープンしたファイルが存在する間繰り返す
@@ -92,6 +92,7 @@ Module FILE_IO
                 End Using
             End Using
         Catch ex As Exception
+            rt = True
         End Try
 
         funChk_Data = rt

@@ -118,6 +118,8 @@ Public Class FrmM_JbkDat
         ' handled button must keep its two-digit step number there to match the Case values below.
         idx = Val(Mid(clickedBtn.Name, 6) & Mid(clickedBtn.Name, 7))
 
+        Opt_gm0200.Checked = False
+        Opt_gm0201.Checked = False
         Rbutton = -1
         DspModeSw = 0
         zno = -1
@@ -247,6 +249,8 @@ Public Class FrmM_JbkDat
                 End If
             Else
                 If Rbutton < 0 Then
+                    Opt_gm0200.Checked = False
+                    Opt_gm0201.Checked = False
                     Call Joubu_Msg()
                     DspModeSw = 0
                     ' Takes focus off the clicked button.
@@ -657,9 +661,9 @@ Public Class FrmM_JbkDat
                     GoTo Exit_Button_Down
                 End If
 
-                ' The limit reads jkd.count, which the delete step below leaves unchanged since it
-                ' only marks entries.
-                If WTN.jkd.count >= 10 Then
+                ' Only points with a positive number count: the delete step below only marks
+                ' entries and leaves jkd.count unchanged.
+                If WTN.jkd.no.Take(WTN.jkd.count).Count(Function(n) n > 0) >= 10 Then
                     MsgBox("検討点は最大10点までです")
                     Exit Sub
                 End If

@@ -305,9 +305,8 @@ Public Class FrmM_MskDat
             j_sts(2) = -1
         End If
 
-        ' Each press moves to the next load case. From 0 it goes to 1 if case 1 exists, else back
-        ' to 0. From 1 it goes to 2 if case 2 exists, else to 0. From 2 it goes to 0 if case 0
-        ' exists, else to 1.
+        ' Each press moves to the next present load case, in the order 0, 1, 2, 0, and stays when
+        ' no other case is present.
         If JYO_JSN_SW = 0 Then
             For i = 0 To 2
                 ' j_sts(i) equals i only for a present case, so this loop only tests whether case
@@ -320,6 +319,8 @@ Public Class FrmM_MskDat
             Next i
             If j = 1 Then
                 JYO_JSN_SW = 1
+            ElseIf j_sts(2) = 2 Then
+                JYO_JSN_SW = 2
             Else
                 JYO_JSN_SW = 0
             End If
@@ -333,8 +334,10 @@ Public Class FrmM_MskDat
             Next i
             If j = 1 Then
                 JYO_JSN_SW = 2
-            Else
+            ElseIf j_sts(0) = 0 Then
                 JYO_JSN_SW = 0
+            Else
+                JYO_JSN_SW = 1
             End If
 
         Else
@@ -347,8 +350,10 @@ Public Class FrmM_MskDat
             Next i
             If j = 1 Then
                 JYO_JSN_SW = 0
-            Else
+            ElseIf j_sts(1) = 1 Then
                 JYO_JSN_SW = 1
+            Else
+                JYO_JSN_SW = 2
             End If
 
         End If

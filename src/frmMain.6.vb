@@ -99,7 +99,7 @@ Partial Public Class frmMain
         '//  ようにする必要がある
         '//
         '// URL Change at 2018.10.19
-        param = "?imp_Login_ID=" & strID & "&imp_PassWord=" & strPass & "&auto"
+        param = "?imp_Login_ID=" & Net.WebUtility.UrlEncode(strID) & "&imp_PassWord=" & Net.WebUtility.UrlEncode(strPass) & "&auto"
         '----------------------------------------------------------------------------
 
         If (strID = "") Or (strPass = "") Then param = ""

@@ -195,6 +195,26 @@ Public Class DesignFileTests
         Assert.Contains(Seen, Function(s) s.Contains(d & "none.tnzを開けません"))
     End Sub
 
+    ''' <summary>
+    ''' The save question compares each check file with its copy from the last new, open or save;
+    ''' a copy that cannot be read counts as a change.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveQuestionComesWhenACopyToCompareIsMissing()
+        OnUi(Sub()
+                 Main.MenuItem_New.PerformClick()
+                 Main.ChkWtnData()
+                 Dim asked = Seen.Count
+                 Assert.Equal(0, FILE_IO.SaveCheck(Main.OpenFileDialog1.FileName, WTN_New_F))
+                 Assert.Equal(asked, Seen.Count)
+
+                 File.Delete(Path.Combine(WTN_PATH, "ORG_HOS.DAT"))
+                 Answers.Enqueue(DialogResult.No)
+                 Assert.Equal(0, FILE_IO.SaveCheck(Main.OpenFileDialog1.FileName, WTN_New_F))
+                 Assert.Contains("保存しますか？", Seen.Last())
+             End Sub)
+    End Sub
+
     ''' <summary>In evaluation mode, where nothing can be saved, an edited design is not asked about.</summary>
     <Fact>
     Public Sub DesignDroppedOnTheWindowOpensWithoutASaveQuestionInEvaluationMode()

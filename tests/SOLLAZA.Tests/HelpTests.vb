@@ -53,6 +53,25 @@ Public Class HelpTests
     End Sub
 
     <Fact>
+    Public Sub UserPageSendsTheStoredIdAndPasswordEncoded()
+        Dim log = ViewerLog()
+        Dim kept = OnUi(Function() {g_UserID, g_UserPass})
+        Try
+            OnUi(Sub()
+                     g_UserID = "U 01"
+                     g_UserPass = "p&w=1#"
+                     Global.SOLLAZA.My.MyProject.Forms.frmMain.MenuItem_User_Page.PerformClick()
+                 End Sub)
+            Assert.Equal("https://license.vendor.example/user/login.jsp?imp_Login_ID=U+01&imp_PassWord=p%26w%3D1%23&auto", ViewerAddress(log))
+        Finally
+            OnUi(Sub()
+                     g_UserID = kept(0)
+                     g_UserPass = kept(1)
+                 End Sub)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RegistrationIsStoredWhereTheStartReadsIt()
         Dim kept = {GetRegValue(Lic, "NAME"), GetRegValue(Lic & "\wtn_win", "UID"), GetRegValue(Lic & "\wtn_win", "PKEY"), GetRegValue(Lic, "PCNO")}
         Try

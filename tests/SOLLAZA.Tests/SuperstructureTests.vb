@@ -199,6 +199,56 @@ Public Class SuperstructureTests
         Assert.True(refused)
     End Sub
 
+    <Fact>
+    Public Sub TenCheckPointsAreTheMostAndADeletedOneFreesItsPlace()
+        Const Full As String = "検討点は最大10点までです"
+        Dim refusals = Seen.Where(Function(s) s.Contains(Full)).Count()
+        Handler = Function(f)
+                      If TypeOf f IsNot frm_Jyobu_mu Then Return False
+                      DirectCast(f, frm_Jyobu_mu).Btn_OK.PerformClick()
+                      Return True
+                  End Function
+        Try
+            OnUi(Sub()
+                     NewDesignOnThePage()
+                     Page().Btn0207_AddKnt.PerformClick()
+                     For i = 1 To 10
+                         Click(0, 3)
+                     Next
+                     Assert.Equal(10, WTN.jkd.count)
+                     Assert.Equal(refusals + 1, Seen.Where(Function(s) s.Contains(Full)).Count())
+
+                     Page().Btn0208_DelKnt.PerformClick()
+                     Click(0, 1)
+                     Click(0, 1)
+                     Page().Btn0207_AddKnt.PerformClick()
+                     Click(0, 3)
+                     Assert.Equal(11, WTN.jkd.count)
+                     Assert.Equal(10, WTN.jkd.no.Take(WTN.jkd.count).Max())
+                 End Sub)
+        Finally
+            Handler = Nothing
+        End Try
+        Assert.Equal(refusals + 1, Seen.Where(Function(s) s.Contains(Full)).Count())
+    End Sub
+
+    ''' <summary>Leaving zoom, by a right click or by another command, lets its button be taken again.</summary>
+    <Fact>
+    Public Sub ZoomButtonComesUpWhenZoomIsLeft()
+        OnUi(Sub()
+                 NewDesignOnThePage()
+                 Page().Opt_gm0200.Checked = True
+                 Click(0, 0, MouseButtons.Right)
+                 Assert.False(Page().Opt_gm0200.Checked)
+                 Page().Opt_gm0200.Checked = True
+                 Assert.StartsWith("拡大領域の", Page().stb1.Text)
+
+                 Page().Btn0201_AddLine.PerformClick()
+                 Assert.False(Page().Opt_gm0200.Checked)
+                 Assert.StartsWith("追加する線分の", Page().stb1.Text)
+             End Sub)
+    End Sub
+
     ''' <summary>
     ''' A layer top of 2.005 is no whole number of the 0.01 steps that trace the layer's edge;
     ''' each case of the schematic is drawn, each within the time limit.
@@ -220,6 +270,48 @@ Public Class SuperstructureTests
         Assert.True(drawing.Wait(60000), "the schematic did not finish drawing")
         Assert.Equal(2.005, OnUi(Function() WTN.sds.lv(0)))
         Assert.Equal({0, 1}, cases)
+    End Sub
+
+    ''' <summary>With 漁港基準 and 許容応力度法, 常時 and 津波時 chosen and 地震時 not, 上載荷重切替 goes 常時, 津波時, 常時.</summary>
+    <Fact>
+    Public Sub LoadCaseButtonStepsOverAnAbsentCase()
+        Dim cases = OnUi(Function()
+                             Main().MenuItem_New.PerformClick()
+                             Main().Rbt_gm0002.Checked = True
+                             Main().Rbt_gm0003.Checked = True
+                             Main().Chk_gm0001.Checked = False
+                             Main().Chk_gm0002.Checked = True
+                             Main().Tool_Bt10.Checked = True
+                             Dim shown As New List(Of Integer) From {JYO_JSN_SW}
+                             For i = 1 To 2
+                                 Global.SOLLAZA.My.MyProject.Forms.FrmM_MskDat.Btn0903_Jyosai.PerformClick()
+                                 shown.Add(JYO_JSN_SW)
+                             Next
+                             Return shown
+                         End Function)
+        Assert.Equal({0, 2, 0}, cases)
+    End Sub
+
+    ''' <summary>A soil that only the pile sections hold takes one colour in every section, whatever its layer.</summary>
+    <Fact>
+    Public Sub PileSectionsShareTheColourOfASoilOnlyTheyHold()
+        Dim colours = OnUi(Function()
+                               Main().MenuItem_New.PerformClick()
+                               Main().Tool_Bt07.Checked = True
+                               Dim soils = Global.SOLLAZA.My.MyProject.Forms.FrmM_DosJkn
+                               soils.Chk_gm0700.Checked = True
+                               For Each s In {0, 1}
+                                   soils.Cmb_gm0700.SelectedIndex = s
+                                   soils.GridofKdos(1, 1).Value = "粘性土"
+                                   soils.GridofKdos(2, 1).Value = "20"
+                               Next
+                               Main().Tool_Bt10.Checked = True
+                               Global.SOLLAZA.My.MyProject.Forms.FrmM_MskDat.Btn0904_Doshitsu.PerformClick()
+                               Return {WTN.tds(0).BrushNum(1), WTN.tds(1).BrushNum(1), WTN.tds(0).BrushNum(0), WTN.sds.BrushNum(0)}
+                           End Function)
+        Assert.Equal(colours(0), colours(1))
+        Assert.Equal(colours(2), colours(3))
+        Assert.NotEqual(colours(0), colours(3))
     End Sub
 
     Private Shared Function Pixels(img As Image) As Color()
